@@ -126,7 +126,7 @@ Public Class CDataCommonBookItem
         '進捗本表の検討チェックリストと検討結果の一覧情報をコピー
         For ii = 0 To 17
             For j = 0 To 3
-                mKentouCheckList(ii, j) = vData.KentouCheckList(ii, j)
+                mKentouCheckList(ii, j) = vData.Item(ii, j)
             Next j
         Next ii
         mKekkaList.Clear()
@@ -203,7 +203,7 @@ Public Class CDataCommonBookItem
         '進捗本表の検討チェックリストと検討結果の一覧情報を比較
         For ii = 0 To 17
             For j = 0 To 3
-                If mKentouCheckList(ii, j).CheckModify(vData.KentouCheckList(ii, j)) Then
+                If mKentouCheckList(ii, j).CheckModify(vData.Item(ii, j)) Then
                     CheckModify = True
                     Exit Function
                 End If
@@ -351,7 +351,7 @@ Public Class CDataCommonBookItem
     ''' <summary>
     ''' Default property, used as item(hanteitype, bookindex). Valid ranges are 0 to 17 and 0 to 3.
     ''' </summary>
-    Default Public Property KentouCheckList(ByVal hanteitype As Integer, ByVal bookindex As Integer) As CDataKentouItem
+    Default Public Property Item(ByVal hanteitype As Integer, ByVal bookindex As Integer) As CDataKentouItem
         Get
             Return mKentouCheckList(hanteitype, bookindex)
         End Get

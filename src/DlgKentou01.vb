@@ -21,7 +21,7 @@ Public Class DlgKentou01
         Dim mstr As String
         Dim errflg As Integer
         Dim koubai As Double
-        koubai = BLANK_DATA_DOUBLE
+        koubai = DBLNULL
         mstr = mJyouken.GetKoubai(errflg, koubai)
         '入力チェック
         If mstr = "" Then
@@ -88,9 +88,9 @@ Public Class DlgKentou01
 
         ' The blank value is shown as DBNull so the editor starts empty instead of showing a
         ' number.
-        Me.txtKirido.EditValue = IIf(mJyouken.Kirido <> BLANK_DATA_DOUBLE, mJyouken.Kirido, DBNull.Value)
+        Me.txtKirido.EditValue = IIf(mJyouken.Kirido <> DBLNULL, mJyouken.Kirido, DBNull.Value)
         Dim errflg As Integer = 0
-        Dim koubai As Double = BLANK_DATA_DOUBLE
+        Dim koubai As Double = DBLNULL
         Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(errflg, koubai))
 
         ' m_hanteityep must be a valid index into HanteiTypeTBL.
@@ -118,7 +118,7 @@ Public Class DlgKentou01
 
         mJyouken.KubunIndex = Me.CmbKubun.SelectedIndex
         Dim errflg As Integer = 0
-        Dim koubai As Double = BLANK_DATA_DOUBLE
+        Dim koubai As Double = DBLNULL
         Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(errflg, koubai))
         setImageData()
 
@@ -131,10 +131,10 @@ Public Class DlgKentou01
         If IsNumeric(sender.Text) Then
             mJyouken.Kirido = sender.Text
         Else
-            mJyouken.Kirido = BLANK_DATA_DOUBLE
+            mJyouken.Kirido = DBLNULL
         End If
         Dim errflg As Integer = 0
-        Dim koubai As Double = BLANK_DATA_DOUBLE
+        Dim koubai As Double = DBLNULL
         Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(errflg, koubai))
 
         setImageData()

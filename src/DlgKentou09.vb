@@ -50,7 +50,7 @@ Public Class DlgKentou09
 
         Dim kbnum As Integer
         Dim sKoubai As String
-        Dim dKoubai As Double = gcNullValue
+        Dim dKoubai As Double = DBLNULL
 
         ' 入力チェック
         sKoubai = mJyouken.GetKoubai(kbnum, dKoubai)
@@ -107,11 +107,11 @@ Public Class DlgKentou09
 
 
         With Me
-            ' gcNullValue is shown as DBNull so the editor appears empty rather than showing the
+            ' DBLNULL is shown as DBNull so the editor appears empty rather than showing the
             ' placeholder number.
-            txtDanseihasokudo.EditValue = IIf(mJyouken.daseihasokudo <> gcNullValue, mJyouken.daseihasokudo, DBNull.Value)
+            txtDanseihasokudo.EditValue = IIf(mJyouken.daseihasokudo <> DBLNULL, mJyouken.daseihasokudo, DBNull.Value)
 
-            UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, gcNullValue))
+            UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
 
             .Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
             setImageData()
@@ -121,15 +121,15 @@ Public Class DlgKentou09
     Private Sub txtDanseihasokudo_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDanseihasokudo.LostFocus
 
         If IsNumeric(sender.Text) Then
-            ' Non-numeric text, including an empty box, is stored as gcNullValue.
+            ' Non-numeric text, including an empty box, is stored as DBLNULL.
             mJyouken.daseihasokudo = sender.Text
         Else
-            mJyouken.daseihasokudo = gcNullValue
+            mJyouken.daseihasokudo = DBLNULL
         End If
 
         ' After each edit, the recommended gradient and the chart are rebuilt from the working
         ' copy.
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, gcNullValue))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
 
         setImageData()
 

@@ -126,7 +126,7 @@ Public Class frmKoubaiList
 
         For i As Integer = 0 To SprdList.Sheets(0).RowCount - 1
             Call SeSprdMainPropertyRow(i)
-            SprdList.Sheets(0).Cells(i, 0).Value = HanteiTypeTBL.Item(mBookItem.KekkaList(i).HanteiType).HanteiMeisyou
+            SprdList.Sheets(0).Cells(i, 0).Value = HanteiTypeTBL(mBookItem.KekkaList(i).HanteiType).HanteiMeisyou
             ' Column 1 is left-aligned by SeSprdMainPropertyRow, so the leading spaces indent the
             ' slope text.
             SprdList.Sheets(0).Cells(i, 1).Value = "      " & mBookItem.KekkaList(i).KekkaKoubai
