@@ -126,7 +126,7 @@ Public Class CDataCommonBookItem
         '進捗本表の検討チェックリストと検討結果の一覧情報をコピー
         For ii = 0 To 17
             For j = 0 To 3
-                mKentouCheckList(ii, j) = vData.Item(ii, j)
+                mKentouCheckList(ii, j).Copy(vData.Item(ii, j))
             Next j
         Next ii
         mKekkaList.Clear()

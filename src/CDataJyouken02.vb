@@ -72,7 +72,7 @@
         End Get
     End Property
     ''' <summary>
-    ''' Indexes 3 and 4 share the same band text. Outside 0-4 gives "".
+    ''' Outside 0-4 gives "".
     ''' </summary>
     Public ReadOnly Property ShihyoukoudoString() As String
         Get
@@ -86,7 +86,7 @@
             ElseIf m_BunruiIndex = 3 Then
                 ShihyoukoudoString = "27～30(mm)相当"
             ElseIf m_BunruiIndex = 4 Then
-                ShihyoukoudoString = "27～30(mm)相当"
+                ShihyoukoudoString = "30～33(mm)相当"
             End If
         End Get
     End Property

@@ -13,8 +13,8 @@ Public Class DlgKentou04
         m_hanteityep = hanteityep
 
         m_Koubai = "1：1.0～1：1.5"
-        ' Matches the lower bound 1.0 of the fixed range above.
-        minkoubai = 1
+        ' The larger figure of the fixed range above, as the other checks take it.
+        minkoubai = 1.5
 
         ' The result is not checked: koubai is written back after OK or Cancel alike, and
         ' minkoubai is already set before the dialog opens.
