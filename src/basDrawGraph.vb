@@ -36,6 +36,7 @@ Module basDrawGraph
         ' enough because nothing is drawn on it. No frame rectangle is given, so the bounds follow
         ' what gets recorded. EmfOnly records plain GDI EMF records only.
         Dim mf As Imaging.Metafile = New System.Drawing.Imaging.Metafile(savefilepath, H, System.Drawing.Imaging.EmfType.EmfOnly)
+        g.ReleaseHdc(H)
 
         ' The bitmap and its Graphics are needed only as the reference while the metafile is
         ' constructed.

@@ -36,6 +36,25 @@ Module basWordOut
         MsgBox("Microsoft Word がインストールされていない可能性があります。" _
             & vbLf & "Microsoft Word 2003 以上がインストールされていることを確認してください。", MsgBoxStyle.Exclamation, "Word出力エラー")
     End Sub
+    '************************************************************************************************
+    '関数名　：WordEnd
+    '機能　　：Word出力の終了（作成した文書を表示する。中止時は保存せずに閉じてWordを終了する）
+    '引数　　：cancel      中止（True:中止、False…表示）
+    '************************************************************************************************
+    Public Sub WordEnd(ByVal cancel As Boolean)
+
+        If PWord Is Nothing Then Exit Sub
+
+        If cancel = True Then
+            PNewWordDoc.Close(Microsoft.Office.Interop.Word.WdSaveOptions.wdDoNotSaveChanges)
+            PWord.Quit()
+            PWord = Nothing
+        Else
+            PWord.Visible = True
+        End If
+        PNewWordDoc = Nothing
+
+    End Sub
     Public Sub FormDock(ByVal dc As Microsoft.Office.Interop.Word.Document)
 
         Dim Src As Microsoft.Office.Interop.Word.Document
