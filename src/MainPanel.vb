@@ -132,13 +132,10 @@ Public Class MainPanel
         End If
 
         ' 起動ファイルの読み込み
-        If fileName <> "" Then
+        If fileName <> "" AndAlso System.IO.File.Exists(fileName) Then
             IsLoad = True
             Dim path As String = fileName
 
-            If Not System.IO.File.Exists(path) Then
-                Exit Sub
-            End If
             LoadDataMain(path)
             UpdateRecentFiles(currentFileName_)
             SetRecentFilesToMenu()
