@@ -62,9 +62,9 @@
             ElseIf m_BunruiIndex = 1 Then
                 DoshituString = "軟質しらす"
             ElseIf m_BunruiIndex = 2 Then
-                DoshituString = "中軟質しらす"
+                DoshituString = "中硬質しらす"
             ElseIf m_BunruiIndex = 3 Then
-                DoshituString = "中軟質しらす"
+                DoshituString = "中硬質しらす"
             ElseIf m_BunruiIndex = 4 Then
                 DoshituString = "硬質しらす"
             End If
