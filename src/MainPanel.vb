@@ -310,7 +310,7 @@ Public Class MainPanel
             result = mChildForm.IsChangedData(PDataMain)
         End If
         If result = True Then
-            basMain.PDataMain = mChildForm.GetDataMain
+            basMain.PDataMain.Copy(mChildForm.GetDataMain)
         End If
 
         If result Or mChangeFlag Then

@@ -48,7 +48,7 @@ Module basRecentFiles
     Public Function GetFileName(ByVal index As Long) As String
         Dim ret As String = ""
         If Not IsNothing(files_) AndAlso index <= UBound(files_) / ItemCount Then
-            ret = files_(index * ItemCount, 1)
+            ret = GetSetting(KeyApp, KeySection, KeyFileName & index, "")
         End If
         GetFileName = ret
     End Function

@@ -275,7 +275,7 @@ Public Class frmKoubaiList
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         Dim wPrintOption As New CDataPrintOption
-        wPrintOption = mDataMain.BookInfo.Item(mDataMain.SelectBookIndex).PrintOption
+        wPrintOption.Copy(mDataMain.BookInfo.Item(mDataMain.SelectBookIndex).PrintOption)
 
         ' The option is written back only when the dialog returns True.
         If DlgPrintOption.ShowForm(wPrintOption) = True Then

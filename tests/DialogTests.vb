@@ -21,19 +21,6 @@ Public Class DialogTests
         Return DirectCast(m.ActiveMdiChild, frmKentouMainBook)
     End Function
 
-    ''' <summary>A user's click on a grid cell (the stand-in's Friend ClickCell).</summary>
-    Private Shared Sub ClickCell(ByVal sprd As FarPoint.Win.Spread.FpSpread, ByVal row As Integer, ByVal col As Integer)
-        sprd.GetType().GetMethod("ClickCell", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sprd, New Object() {row, col})
-    End Sub
-
-    ''' <summary>
-    ''' Runs clicks that open a further modal window after the handler returns, so the harness can
-    ''' answer that window (its watcher does not run again while a handler is running).
-    ''' </summary>
-    Private Shared Sub Later(ByVal dlg As Form, ByVal clicks As Action)
-        dlg.BeginInvoke(clicks)
-    End Sub
-
     Private Shared Function BookItem(ByVal f As frmKentouMainBook) As CDataCommonBookItem
         Return DirectCast(UI.Field(f, "mBookItem"), CDataCommonBookItem)
     End Function
@@ -124,11 +111,9 @@ Public Class DialogTests
                    UI.OnModal(Sub(d)
                                   Dim dlg = DirectCast(d, DlgKentou11)
                                   UI.Answer(texts)
-                                  Later(dlg, Sub()
-                                                 dlg.OK_Button.PerformClick()
-                                                 stillOpen = dlg.Visible AndAlso dlg.DialogResult = DialogResult.None
-                                                 dlg.Cancel_Button.PerformClick()
-                                             End Sub)
+                                  dlg.OK_Button.PerformClick()
+                                  stillOpen = dlg.Visible AndAlso dlg.DialogResult = DialogResult.None
+                                  dlg.Cancel_Button.PerformClick()
                               End Sub)
                    ClickCell(f.SprdMain, 10, ColButton)
                    UI.Pump()
@@ -153,10 +138,8 @@ Public Class DialogTests
                                                  title = r.GetType().Name & ": " & r.Text
                                                  r.DialogResult = DialogResult.OK
                                              End Sub)
-                                  Later(dlg, Sub()
-                                                 dlg.SBtnKaisetu.PerformClick()
-                                                 dlg.Cancel_Button.PerformClick()
-                                             End Sub)
+                                  dlg.SBtnKaisetu.PerformClick()
+                                  dlg.Cancel_Button.PerformClick()
                               End Sub)
                    ClickCell(f.SprdMain, 4, ColButton)
                    UI.Pump()

@@ -10,11 +10,6 @@ Public Class RuleTests
 
     Private Const OutOfRange As String = "適用範囲を超えています"
 
-    ''' <summary>A user's click on a grid cell (the stand-in's Friend ClickCell).</summary>
-    Private Shared Sub ClickCell(ByVal sprd As FarPoint.Win.Spread.FpSpread, ByVal row As Integer, ByVal col As Integer)
-        sprd.GetType().GetMethod("ClickCell", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sprd, New Object() {row, col})
-    End Sub
-
     <Fact>
     Public Sub Type01_ClassAndCutHeightPickTheRowAndAHeightBetweenRowsIsOutOfRange()
         Dim j As New CDataJyouken01

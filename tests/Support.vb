@@ -119,9 +119,13 @@ Friend Module UI
         For Each f As Form In Application.OpenForms
             If f.Visible AndAlso f.Modal AndAlso Not mSeen.Contains(f) Then
                 mSeen.Add(f)
-                mSeen.RemoveAll(Function(x) x.IsDisposed)
+                ' A window that is closed (hidden) and shown again, like a default instance, counts anew.
+                AddHandler f.VisibleChanged, AddressOf Forget
+                Dim modal As Form = f
                 If mHandlers.Count > 0 Then
-                    mHandlers.Dequeue()(f)
+                    ' Run after this tick, so that a window the handler opens in turn is watched too.
+                    Dim handler = mHandlers.Dequeue()
+                    mHost.BeginInvoke(New MethodInvoker(Sub() handler(modal)))
                 ElseIf AnswerIfAsked <> MsgBoxResult.Ok AndAlso MessageText(f).Contains("保存しますか") Then
                     f.DialogResult = CType(AnswerIfAsked, DialogResult)
                 Else
@@ -134,11 +138,31 @@ Friend Module UI
         Next
     End Sub
 
+    Private Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+        Dim f = DirectCast(sender, Form)
+        If Not f.Visible Then
+            mSeen.Remove(f)
+            RemoveHandler f.VisibleChanged, AddressOf Forget
+        End If
+    End Sub
+
     ''' <summary>Lets the program's windows handle what is queued for them.</summary>
     Public Sub Pump()
         For i As Integer = 1 To 5
             Application.DoEvents()
         Next
+    End Sub
+
+    ''' <summary>A user's click on a grid cell: the FarPoint stand-in's own press and release.</summary>
+    Public Sub ClickCell(ByVal grid As FarPoint.Win.Spread.FpSpread, ByVal row As Integer, ByVal col As Integer)
+        Invoke(grid, "ClickCell", row, col)
+        Pump()
+    End Sub
+
+    ''' <summary>A user's left click at a point of a shape container (the PowerPacks stand-in hands it to the shape there).</summary>
+    Public Sub ClickAt(ByVal container As Microsoft.VisualBasic.PowerPacks.ShapeContainer, ByVal p As Drawing.Point)
+        Invoke(container, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+        Pump()
     End Sub
 
     ''' <summary>Reads a private field of the program's object (e.g. a form's working copy).</summary>
