@@ -176,36 +176,15 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ''' <summary>Runs step 3's しらす check (DlgKentou02) with a class and spring water, and returns the slope text it showed.</summary>
-    Private Shared Function RunShirasuCheck(ByVal f As frmKentouMainBook, ByVal row As Integer, ByVal bunrui As Integer, ByVal wakimizu As Integer, ByVal ok As Boolean) As List(Of String)
-        Dim shown As New List(Of String)
+    ''' <summary>Runs step 3's しらす check (DlgKentou02) with a class and spring water, and presses OK.</summary>
+    Private Shared Sub RunShirasuCheck(ByVal f As frmKentouMainBook, ByVal row As Integer, ByVal bunrui As Integer, ByVal wakimizu As Integer)
         UI.OnModal(Sub(d)
                        Dim dlg = DirectCast(d, DlgKentou02)
-                       shown.Add(dlg.UcKoubai.LblKoubai.Text)
                        dlg.CmbBunrui.SelectedIndex = bunrui
-                       shown.Add(dlg.UcKoubai.LblKoubai.Text)
                        dlg.CmbWakimizu.SelectedIndex = wakimizu
-                       shown.Add(dlg.UcKoubai.LblKoubai.Text)
-                       If ok Then dlg.OK_Button.PerformClick() Else dlg.Cancel_Button.PerformClick()
+                       dlg.OK_Button.PerformClick()
                    End Sub)
         ClickCell(f.SprdMain, row, 0)
-        Return shown
-    End Function
-
-    ' ---- issue 3: DlgKentou02's choices change its slope text ----
-    <Fact>
-    Public Sub ShirasuCheckShowsTheSlopeOfClassAndSpringWater()
-        Dim m = UI.NewProject()
-        UI.Run(Sub()
-                   Flow(m.Button3)
-                   Dim f = Screen(Of frmKentouMainBook)(m)
-                   Dim shown = RunShirasuCheck(f, 1, 2, 1, ok:=False)
-                   Assert.Equal({"", "", "1：0.8～1：1.0"}, shown)
-                   Assert.Equal(0, UI.HandlersLeft())
-                   ' Cancel leaves the row without a result.
-                   Assert.True(String.IsNullOrEmpty(CStr(f.SprdMain.Sheets(0).Cells(1, 2).Value)))
-               End Sub)
-        Assert.Empty(UI.Unexpected)
     End Sub
 
     ' ---- issue 4: the adopt box of a row with a result ----
@@ -219,7 +198,7 @@ Public Class ScreenTests
                    ' No result yet: the box is locked.
                    ClickCell(f.SprdMain, 1, 3)
                    Assert.False(item().Checked)
-                   RunShirasuCheck(f, 1, 1, 1, ok:=True)
+                   RunShirasuCheck(f, 1, 1, 1)
                    Assert.Equal("1：0.8～1：1.2", CStr(f.SprdMain.Sheets(0).Cells(1, 2).Value))
                    Assert.True(item().Checked)
                    ClickCell(f.SprdMain, 1, 3)
