@@ -50,7 +50,8 @@ Public Class DialogTests
                    Assert.Equal("1：0.8～1：1.2", f.SprdMain.ActiveSheet.Cells(1, ColKekka).Text)
                    Assert.Equal(True, f.SprdMain.ActiveSheet.Cells(1, ColCheck).Value)
                    Assert.False(f.SprdMain.ActiveSheet.Cells(1, ColCheck).Locked)
-                   ' Leaving the step hands the result to the program's data.
+                   ' The screen edits its own copy; leaving the step hands the result to the program's data.
+                   Assert.Equal("", basMain.PDataMain.BookInfo.Item(1).Item(2, 1).KekkaKoubai)
                    m.Button1.PerformClick()
                    UI.Pump()
                    Assert.Equal("1：0.8～1：1.2", basMain.PDataMain.BookInfo.Item(1).Item(2, 1).KekkaKoubai)

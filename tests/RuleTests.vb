@@ -38,6 +38,9 @@ Public Class RuleTests
         Assert.Equal(1.0, min)
         ' The class the dialog's list and reference table name (中硬質), as the report prints it.
         Assert.Equal("分類：中硬質しらす  湧水：なし", j.GetJyouken())
+        ' The report's hardness band follows the class as the reference table gives it.
+        j.BunruiIndex = 4
+        Assert.Equal({"硬質しらす", "30～33(mm)相当"}, {j.DoshituString, j.ShihyoukoudoString})
     End Sub
 
     <Fact>
