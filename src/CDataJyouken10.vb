@@ -65,8 +65,8 @@ Public Class CDataJyouken10
         End If
 
         ' A higher crack coefficient needs a gentler slope. For example, 0.85 gives 1：1.3, and
-        ' 0.97 to 1 gives 1：1.6. Coefficients above 1 or below 0.72 are outside the table and set
-        ' ErrNo.
+        ' 0.97 to 1 gives 1：1.6. Coefficients above 1, below 0.72 or between bands are outside the
+        ' table and set ErrNo.
         If 0.72 <= m_KiretuKeisuu And m_KiretuKeisuu <= 0.73 Then
             minValue = 0.7
         ElseIf 0.74 <= m_KiretuKeisuu And m_KiretuKeisuu <= 0.75 Then
@@ -90,6 +90,8 @@ Public Class CDataJyouken10
         ElseIf 1 < m_KiretuKeisuu Then
             ErrNo = 1
         ElseIf m_KiretuKeisuu < 0.72 Then
+            ErrNo = 1
+        Else
             ErrNo = 1
         End If
 
