@@ -164,7 +164,9 @@ Imports VB = Microsoft.VisualBasic
 
     '適用条件（勾配範囲）取得 （計画・検討シート）
     Function GetJyouken() As String
-        GetJyouken = "岩質区分：" & KubunString & "  切土高：" & Format(Kirido, PFormat.Kiridodaka) & "(m)"
+        Dim wKirido As String = ""
+        If m_Kirido <> -1.0E+308 Then wKirido = Format(Kirido, PFormat.Kiridodaka)
+        GetJyouken = "岩質区分：" & KubunString & "  切土高：" & wKirido & "(m)"
     End Function
 
     '切土高の範囲インデックス
