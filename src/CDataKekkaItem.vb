@@ -35,9 +35,12 @@ Imports VB = Microsoft.VisualBasic
 
     Sub Copy(ByVal vData As CDataKekkaItem)
         m_MainBookType = vData.MainBookType
-        ' Assigns the reference, so both objects share one Collection. A later change to either
-        ' list shows in both, and CheckModify between them sees no difference in it.
-        mBookTypeList = vData.BookTypeList
+        ' Copies the items into a new Collection, so a later change to either list does not show
+        ' in the other.
+        mBookTypeList = New Collection
+        For Each wItem As Object In vData.BookTypeList
+            mBookTypeList.Add(wItem)
+        Next wItem
         m_BookType = vData.BookType
         m_HanteiType = vData.HanteiType
         m_Jyouken = vData.Jyouken
@@ -51,8 +54,10 @@ Imports VB = Microsoft.VisualBasic
             Return True
         End If
 
-        ' Items are compared by position up to this list's count. vData's list needs at least as
-        ' many items, and any extra items in it are not compared.
+        ' Lists of different counts differ; otherwise items are compared by position.
+        If mBookTypeList.Count <> vData.BookTypeList.Count Then
+            Return True
+        End If
         For wIndex As Integer = 1 To mBookTypeList.Count
             If mBookTypeList.Item(wIndex) <> vData.BookTypeList.Item(wIndex) Then
                 Return True
