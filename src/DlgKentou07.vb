@@ -65,9 +65,8 @@ Public Class DlgKentou07
 
         ' Only KubunIndex and KiridoIndex are passed, so the chart does not depend on HenriIndex.
         Dim fPath As String = DrawMetaFile_07(0.76, mJyouken.KubunIndex, mJyouken.KiridoIndex)
-        Dim fs As New System.IO.FileStream(fPath, System.IO.FileMode.Open)
-        Me.PicGraph.Image = System.Drawing.Bitmap.FromStream(fs)
-        fs.Close()
+        Dim ms As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(fPath))
+        Me.PicGraph.Image = System.Drawing.Bitmap.FromStream(ms)
         DeleteMetafile()
     End Sub
 
@@ -260,5 +259,6 @@ Public Class DlgKentou07
         Dim fromKS As New RefKentouKaisetu
         fromKS.ShowForm(m_hanteityep)
         fromKS.Close()
+        fromKS.Dispose()
     End Sub
 End Class
