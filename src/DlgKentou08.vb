@@ -88,6 +88,8 @@ Public Class DlgKentou08
         CmbKubun1.SelectedIndex = mJyouken.Kubun1Index
         CmbKubun2.SelectedIndex = mJyouken.Kubun2Index
         CmbKirido.SelectedIndex = mJyouken.KiridoIndex
+        CmbKubun2.Enabled = (mJyouken.Kubun1Index <> 2)
+        Call SetCtrlColor()
         UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
         ' m_hanteityep must be a valid index into HanteiTypeTBL.
         Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
