@@ -201,7 +201,7 @@ Partial Class DlgKentou11
         Me.SprdShirasu_Sheet1.Cells.Get(2, 1).Value = "1 ： 0.5　〃"
         Me.SprdShirasu_Sheet1.Cells.Get(2, 1).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
         Me.SprdShirasu_Sheet1.Cells.Get(2, 2).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
-        Me.SprdShirasu_Sheet1.Cells.Get(2, 2).Locked = False
+        Me.SprdShirasu_Sheet1.Cells.Get(2, 2).Locked = True
         Me.SprdShirasu_Sheet1.Cells.Get(2, 2).Value = "土壌硬度おおよそ27mm以上で植生困難"
         Me.SprdShirasu_Sheet1.Cells.Get(2, 2).VerticalAlignment = FarPoint.Win.Spread.CellVerticalAlignment.Center
         Me.SprdShirasu_Sheet1.Cells.Get(3, 0).HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Center
