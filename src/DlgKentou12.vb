@@ -88,6 +88,8 @@ Public Class DlgKentou12
         CmbKubun2.SelectedIndex = mJyouken.Kubun2Index
         CmbKirido.SelectedIndex = mJyouken.KiridoIndex
         UcKoubai.SetKoubaiString(mJyouken.GetKoubai())
+        CmbKubun2.Enabled = (mJyouken.Kubun1Index <> 2)
+        SetCtrlColor()
 
         'タイトル設定
         Me.Text = HanteiTypeTBL(Me.m_hanteityep).HanteiMeisyou
