@@ -59,9 +59,8 @@ Public Class DlgKentou13
     Dim rfile As String
     rfile = DrawMetaFile_07(0.76, mJyouken.KubunIndex, mJyouken.KiridoIndex)
 
-    Dim fs As New System.IO.FileStream(rfile, IO.FileMode.Open)
-    Me.PicGraph.Image = Image.FromStream(fs)
-    fs.Close()
+    Dim ms As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(rfile))
+    Me.PicGraph.Image = Image.FromStream(ms)
 
     DeleteMetafile()
 
@@ -77,6 +76,8 @@ Public Class DlgKentou13
     UcKoubai.SetKoubaiString(mJyouken.GetKoubai)
 
     Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
+
+    SetCtrlColor()
 
     setImageData()
 
