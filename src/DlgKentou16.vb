@@ -126,12 +126,10 @@ Public Class DlgKentou16
         ' before this call.
         metaFileName = DrawMetaFile_16(xScale, shikibetuti, mJyouken.AlphaDash)
 
-        'FileStreamオブジェクトの作成 
-        Dim fs As New System.IO.FileStream(metaFileName, System.IO.FileMode.Open)
+        'メタファイルを読み込み、画像用のMemoryStreamを作成（画像の存続中は開いたまま）
+        Dim ms As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(metaFileName))
 
-        PictureBox1.Image = Bitmap.FromStream(fs)
-        'FileStreamを閉じる
-        fs.Close()
+        PictureBox1.Image = Bitmap.FromStream(ms)
 
         'メタファイル削除
         DeleteMetafile()
