@@ -6,9 +6,11 @@ Public Class LayoutManagerFlowchart
     Private mButtonList() As Object
     Private mLine As Object
     Private mBtnSpan As Long
+    Private mLineShown As Boolean = True
     Public Sub InitializeButtonList(ByRef aButtonList() As Object, ByRef aLine As Object, Optional ByVal BtnSpan As Long = 140)
         mButtonList = aButtonList
         mLine = aLine
+        If Not aLine Is Nothing Then mLineShown = aLine.Visible
         mBtnSpan = BtnSpan
     End Sub
     Private PosBtnNo() As Integer
@@ -21,6 +23,7 @@ Public Class LayoutManagerFlowchart
     Public Sub FlowLineVisivled(ByVal BolFlag As Boolean)
         If mLine Is Nothing Then Exit Sub
 
+        mLineShown = BolFlag
         mLine.Visible = BolFlag
     End Sub
     Public Sub SetFlowchartLayout(ByVal BtnList As FlowBtnList)
@@ -40,6 +43,7 @@ Public Class LayoutManagerFlowchart
         mLine.y1 = PosY + mButtonList(0).Height
         TotVisibleBtn = 0
         For j = 1 To UBound(mButtonList)
+            If j > BtnList.count Then Exit For
             If BtnList.Item(j).Visibled = True Then
                 mLine.y2 = PosY
 
@@ -62,7 +66,7 @@ Public Class LayoutManagerFlowchart
         Next
 
         ' A line hidden by FlowLineVisivled stays hidden; one button needs no line.
-        If TotVisibleBtn <= 1 Or mLine.Visible = False Then
+        If TotVisibleBtn <= 1 Or mLineShown = False Then
             mLine.Visible = False
         Else
             mLine.Visible = True
