@@ -100,15 +100,13 @@ Public Class PicGraph
             PictureBox1.Image = Nothing
         End If
 
-        Dim Stream As FileStream
+        Dim Stream As MemoryStream
         ' グラフ描画
         Dim tmpPath As String = DrawMetaFile_15(0.77, mJyouken.KubunIndex, mJyouken.GetKiridoIndex())
 
-        Stream = New FileStream(tmpPath, FileMode.Open)
+        Stream = New MemoryStream(File.ReadAllBytes(tmpPath))
 
         PictureBox1.Image = Image.FromStream(Stream)
-
-        Stream.Close()
 
         'メモリに読み込んでいるので一時ファイルを削除
         DeleteMetafile()
