@@ -105,6 +105,7 @@ Module basDrawGraph
         g.DrawImage(mf01, InmageRect)
         g.Dispose()
         mf.Dispose()
+        mf01.Dispose()
         ' The returned path is the shared file, which the next DrawMetaFile call replaces.
         Return emfFilePath
     End Function
@@ -243,6 +244,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -332,6 +334,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -444,6 +447,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
     ''' <summary>
@@ -522,6 +526,7 @@ Module basDrawGraph
             g.Dispose()
             mf.Dispose()
         End If
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -616,6 +621,7 @@ Module basDrawGraph
             g.Dispose()
             mf.Dispose()
         End If
+        mf01.Dispose()
         Return emfFilePath
     End Function
     ''' <summary>
@@ -687,6 +693,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -779,6 +786,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -886,6 +894,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -979,6 +988,7 @@ Module basDrawGraph
             g.Dispose()
             mf.Dispose()
         End If
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
@@ -1031,6 +1041,7 @@ Module basDrawGraph
             mf.Dispose()
         End If
 
+        mf01.Dispose()
         Return emfFilePath
     End Function
 
