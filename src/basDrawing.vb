@@ -14,7 +14,7 @@ Module basDrawing
     End Sub
     Public Sub DrawGraphLine(ByVal Objg As System.Drawing.Graphics, ByVal bairitu As Double, ByVal point() As Drawing.Point)
 
-        DrawPolygon(Objg, bairitu, New Pen(DRAW_GRAPH_PAINTCOLOR, 1), New SolidBrush(DRAW_GRAPH_PAINTCOLOR), point)
+        DrawLines(Objg, bairitu, New Pen(DRAW_GRAPH_PAINTCOLOR, 1), point)
     End Sub
 
     Public Sub DrawRectangle(ByVal Objg As System.Drawing.Graphics, ByVal bairitu As Double, ByVal x As Double, ByVal y As Double _
@@ -35,12 +35,12 @@ Module basDrawing
         If (0 <= x) Then
             left = x - r
         Else
-            left = x + r
+            left = x - r
         End If
         If (0 <= y) Then
             top = y + r
         Else
-            top = y - r
+            top = y + r
         End If
         rect = New Rectangle(left * bairitu, -top * bairitu, r * 2 * bairitu, r * 2 * bairitu)
         If startangle = 0 And endangle = 360 Then
