@@ -208,7 +208,12 @@ Module basMain
                                 OSName = "Windows Vista/Windows Server 2008"
                             Case 1
                                 OSName = "Windows 7/Windows Server 2008 R2"
+                            Case Else
+                                OSName = "Windows 8 以降"
                         End Select
+
+                    Case Is >= 10
+                        OSName = "Windows 10 以降"
 
                 End Select
 
