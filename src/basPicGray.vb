@@ -40,6 +40,8 @@ Module basPicGray
                            0, 0, intWidth, intHeight, System.Drawing.GraphicsUnit.Pixel, atr)
 
         grGraph.Dispose()
+        atr.Dispose()
+        bmpOriginal.Dispose()
 
         If Not pbTarget.Image Is Nothing Then
             If pbTarget.Image Is bmpOriginal = False Then
