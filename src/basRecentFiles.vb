@@ -108,7 +108,7 @@ Module basRecentFiles
             Exit Function
         End If
 
-        strs = Split(fileName, ".")
+        strs = Split(GetFileNameFromPath(fileName), ".")
         If UBound(strs) > 0 Then
             ret = strs(UBound(strs))
         Else
@@ -119,7 +119,7 @@ Module basRecentFiles
 
     Public Function CutFileName(ByVal fileName As String, ByVal length As Integer, Optional ByVal tailStr As String = "...") As String
         Dim o As Long, s As String
-        o = lstrlen(fileName)
+        o = Len(fileName)
 
         If o > length Then
             s = Left(fileName, length) & tailStr
