@@ -294,7 +294,7 @@ L0:
             ' and its gradient from the book. Other types use the condition and gradient
             ' stored on the result.
             If BookItem.KekkaList(ItemRow).HanteiType = 0 Then
-                Item.Add(BaseNorikoubaiReportTBL(BookItem.NoriTableIndex).DoshituString)
+                Item.Add(If(BookItem.NoriTableIndex <> -1, BaseNorikoubaiReportTBL(BookItem.NoriTableIndex).DoshituString, ""))
                 Item.Add(BookItem.NoriiTableKoubai)
             Else
                 Item.Add(BookItem.KekkaList(ItemRow).Jyouken)
