@@ -22,8 +22,12 @@ Module basSirialize
         Dim bf As New System.Runtime.Serialization.Formatters.Binary. _
                 BinaryFormatter()
 
-        Dim obj As Object = bf.Deserialize(fs)
-        fs.Close()
+        Dim obj As Object
+        Try
+            obj = bf.Deserialize(fs)
+        Finally
+            fs.Close()
+        End Try
 
         Return obj
 
@@ -37,8 +41,11 @@ Module basSirialize
         Dim bf As New System.Runtime.Serialization.Formatters.Binary. _
                 BinaryFormatter()
 
-        bf.Serialize(fs, obj)
-        fs.Close()
+        Try
+            bf.Serialize(fs, obj)
+        Finally
+            fs.Close()
+        End Try
     End Sub
 
 End Module

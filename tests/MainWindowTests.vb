@@ -201,6 +201,8 @@ Public Class MainWindowTests
                        UI.Answer(texts)
                        m.MenuRecentFile0.PerformClick()
                        UI.Pump()
+                       ' The failed read has let go of the file: it can be written again.
+                       IO.File.WriteAllText(file, "")
                    End Sub)
             Assert.Equal({"旧データファイルの読み込みです", "読み込みに失敗しました。"}, texts)
             Assert.Empty(UI.Unexpected)
