@@ -151,11 +151,11 @@ Module basWordOut
         myFind.MatchAllWordForms = False
         myFind.MatchSoundsLike = False
         myFind.Text = "#" & seekString & "#"
-        myFind.Execute()
-
-        objshape = myFind.Application.Selection.InlineShapes.AddPicture(StImageFilename, False, True)
-        objshape.Height = (objshape.Height * 1.333 * DoRate) / 100
-        objshape.Width = (objshape.Width * 1.333 * DoRate) / 100
+        If myFind.Execute() Then
+            objshape = myFind.Application.Selection.InlineShapes.AddPicture(StImageFilename, False, True)
+            objshape.Height = (objshape.Height * 1.333 * DoRate) / 100
+            objshape.Width = (objshape.Width * 1.333 * DoRate) / 100
+        End If
         myFind = Nothing
         objshape = Nothing
 
