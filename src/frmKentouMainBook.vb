@@ -269,6 +269,7 @@ Public Class frmKentouMainBook
                     ReDim Preserve Me.SubIndexList1(idx)
                     ReDim Preserve Me.SubIndexList2(idx)
                 End If
+                If Not flag Then Continue For
 
                 ' Column 3 is the lower-indexed other book and column 4 the higher. This must stay
                 ' in step with Lblbook1Index and Lblbook2Index set in Load.
