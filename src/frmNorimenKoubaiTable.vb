@@ -149,6 +149,9 @@ Public Class frmNorimenKoubaiTable
             ' Only columns 0 to 3 are recoloured; the check box column keeps its own colour.
             SprdNoriTable.Sheets(0).Cells(0, 0, SprdNoriTable.Sheets(0).RowCount - 1, 3).BackColor = SPREAD_BACKCOLOR
             SprdNoriTable.ActiveSheet.LockForeColor = Color.Black
+            If mBookItem.NoriTableIndex <> -1 Then
+                SetBackColorSelectCel(True, mBookItem.NoriTableIndex)
+            End If
 
         Else
             SprdNoriTable.Sheets(0).Cells(0, 0, SprdNoriTable.Sheets(0).RowCount - 1, 3).BackColor = Color.FromKnownColor(KnownColor.Control)
@@ -257,7 +260,7 @@ Public Class frmNorimenKoubaiTable
 
     Private Sub BtnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnWeb.Click
 
-        If AppMessageBox("最適切土の技術情報ページにアクセスしますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+        If AppMessageBox("最適切土の技術情報ページにアクセスしますか？", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
             System.Diagnostics.Process.Start("http://www.software-vendor.example/soft/technicalinfo/Kirido/index.htm")
         End If
     End Sub

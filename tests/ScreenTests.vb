@@ -108,6 +108,10 @@ Public Class ScreenTests
                    Assert.Equal(7, book.NoriTableIndex)
                    Assert.Equal(basTable.BaseNorikoubaiReportTBL(7).KoubaiString, book.NoriiTableKoubai)
                    Assert.False(CBool(f.SprdNoriTable.Sheets(0).Cells(5, 4).Value))
+                   ' Turning the table off and on again keeps the adopted row marked.
+                   f.CheckNorimenkoubai.Checked = False
+                   f.CheckNorimenkoubai.Checked = True
+                   Assert.Equal(SPREAD_BACKCOLOR_SELECT.ToArgb(), f.SprdNoriTable.Sheets(0).Cells(7, 3).BackColor.ToArgb())
                    Flow(m.Button1)
                    Dim kept = basMain.PDataMain.BookInfo.Item(1)
                    Assert.True(kept.IsNoriTable)
