@@ -47,7 +47,7 @@ Public Class DlgKentou01
     Private Sub setImageData()
 
         Dim metafile As String
-        Dim fs As FileStream
+        Dim ms As MemoryStream
 
         ' The old image is disposed before a new one is loaded, so each redraw releases the
         ' previous picture.
@@ -58,9 +58,8 @@ Public Class DlgKentou01
 
         'メタファイル作成
         metafile = DrawMetaFile_01(0.76, mJyouken.KubunIndex, mJyouken.GetKiridoIndex())
-        fs = New FileStream(metafile, FileMode.Open)
-        Me.PictureBox2.Image = Image.FromStream(fs)
-        fs.Close()
+        ms = New MemoryStream(File.ReadAllBytes(metafile))
+        Me.PictureBox2.Image = Image.FromStream(ms)
 
         If Me.PictureBox1.Image IsNot Nothing Then
             Me.PictureBox1.Image.Dispose()
@@ -69,9 +68,8 @@ Public Class DlgKentou01
 
         'メタファイル作成
         metafile = DrawMetaFile_01Kubun(0.76, mJyouken.KubunIndex)
-        fs = New FileStream(metafile, FileMode.Open)
-        Me.PictureBox1.Image = Image.FromStream(fs)
-        fs.Close()
+        ms = New MemoryStream(File.ReadAllBytes(metafile))
+        Me.PictureBox1.Image = Image.FromStream(ms)
 
         DeleteMetafile()
 

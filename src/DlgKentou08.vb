@@ -54,7 +54,7 @@ Public Class DlgKentou08
     ' 図画像の読込み
     '==============================================================================
     Private Sub setImageData()
-        Dim mstrm As System.IO.FileStream
+        Dim mstrm As System.IO.MemoryStream
 
         ' The old image is disposed before a new one replaces it, so its GDI resources are
         ' released on every redraw.
@@ -66,10 +66,8 @@ Public Class DlgKentou08
         ' The chart is drawn from the current three indices, so any of them may be -1 here.
         Dim filePath As String = basDrawGraph.DrawMetaFile_08(0.76, mJyouken.Kubun1Index, mJyouken.Kubun2Index, mJyouken.KiridoIndex)
 
-        mstrm = New System.IO.FileStream(filePath, System.IO.FileMode.Open)
+        mstrm = New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filePath))
         PictureBox1.Image = System.Drawing.Image.FromStream(mstrm)
-
-        mstrm.Close()
 
         'テンポラリファイルを全て削除する
         basDrawGraph.DeleteMetafile()

@@ -76,7 +76,7 @@ Public Class DlgKentou09
 
     Private Sub setImageData()
 
-        Dim stream As System.IO.FileStream
+        Dim stream As System.IO.MemoryStream
         Dim MetafileName As String
 
 
@@ -92,9 +92,8 @@ Public Class DlgKentou09
         MetafileName = DrawMetaFile_09(0.77, dKoubai)
 
         '作成したメタファイルをＰｉｃｔｕｒｅＢｏｘに読み込む
-        stream = New System.IO.FileStream(MetafileName, IO.FileMode.Open)
+        stream = New System.IO.MemoryStream(System.IO.File.ReadAllBytes(MetafileName))
         PictureBox1.Image = System.Drawing.Image.FromStream(stream)
-        stream.Close()
 
         '一時ファイルの削除
         DeleteMetafile()

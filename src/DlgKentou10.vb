@@ -51,14 +51,13 @@ Public Class DlgKentou10
         End If
 
         Dim sPath As String
-        Dim mStream As System.IO.FileStream
+        Dim mStream As System.IO.MemoryStream
         Dim nKoubai As Double
         mJyouken.GetKoubai(0, nKoubai)
         sPath = DrawMetaFile_10(0.77, nKoubai)
 
-        mStream = New System.IO.FileStream(sPath, System.IO.FileMode.Open)
+        mStream = New System.IO.MemoryStream(System.IO.File.ReadAllBytes(sPath))
         PictureBox1.Image = Image.FromStream(mStream)
-        mStream.Close()
         DeleteMetafile()
 
     End Sub

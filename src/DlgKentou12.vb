@@ -64,14 +64,11 @@ Public Class DlgKentou12
         filepath = DrawMetaFile_08(0.76, mJyouken.Kubun1Index, _
                                     mJyouken.Kubun2Index, mJyouken.KiridoIndex)
 
-        '指定したファイルを開く FileModeは、開き方を設定する
-        Dim r As New System.IO.FileStream(filepath, System.IO.FileMode.Open)
+        '指定したファイルを読み込む
+        Dim r As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(filepath))
 
         'Streamの読み込み
         Me.PictureBox1.Image = System.Drawing.Image.FromStream(r)
-
-        '後処理
-        r.Close()
 
         'ファイル削除
         DeleteMetafile()

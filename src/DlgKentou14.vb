@@ -66,9 +66,8 @@ Public Class DlgKentou14
 
 
         ' The drawn file is opened only to load the image and is then deleted.
-        Dim fs As New System.IO.FileStream(pts, System.IO.FileMode.Open)
-        PicGraph2.Image = System.Drawing.Image.FromStream(fs)
-        fs.Close()
+        Dim ms As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(pts))
+        PicGraph2.Image = System.Drawing.Image.FromStream(ms)
 
         DeleteMetafile()
 
@@ -87,9 +86,8 @@ Public Class DlgKentou14
         Dim pts As String = DrawMetaFile_14_Hyou(0.76, mJyouken.KubunIndex)
 
 
-        Dim fs As New System.IO.FileStream(pts, System.IO.FileMode.Open)
-        PicGraph1.Image = System.Drawing.Image.FromStream(fs)
-        fs.Close()
+        Dim ms As New System.IO.MemoryStream(System.IO.File.ReadAllBytes(pts))
+        PicGraph1.Image = System.Drawing.Image.FromStream(ms)
 
         DeleteMetafile()
 

@@ -69,7 +69,7 @@ Public Class DlgKentou17
     '　備考：
     '-----------------------------------------------------------------------------
     Private Sub setImageData()
-        Dim fs As FileStream        'ファイルストリームクラス
+        Dim ms As MemoryStream        'メモリストリームクラス
         Dim sFile As String
         Dim dKoubai As Double
         Dim iRet As Integer = 0
@@ -84,9 +84,8 @@ Public Class DlgKentou17
 
         'メタファイルを生成
         sFile = basDrawGraph.DrawMetaFile_17(0.77, dKoubai)
-        fs = New FileStream(sFile, FileMode.Open)
-        PictureBox1.Image = Image.FromStream(fs)
-        fs.Close()
+        ms = New MemoryStream(File.ReadAllBytes(sFile))
+        PictureBox1.Image = Image.FromStream(ms)
         basDrawGraph.DeleteMetafile()    '図面用メタファイルを削除
 
     End Sub
