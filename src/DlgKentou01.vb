@@ -144,6 +144,7 @@ Public Class DlgKentou01
         Dim frm As New RefKentouKaisetu
         frm.ShowForm(m_hanteityep)
         frm.Close()
+        frm.Dispose()
 
     End Sub
 

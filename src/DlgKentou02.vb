@@ -75,6 +75,7 @@ Public Class DlgKentou02
         objRef.ShowForm(m_hanteityep)
 
         objRef.Close()
+        objRef.Dispose()
 
     End Sub
     Private Sub SetCtrlColor()

@@ -66,6 +66,7 @@ Public Class DlgKentou03
         Dim dlg As New RefKentouKaisetu
         dlg.ShowForm(m_hanteityep)
         dlg.Close()
+        dlg.Dispose()
     End Sub
 
     ''' <summary>

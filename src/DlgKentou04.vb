@@ -48,6 +48,7 @@ Public Class DlgKentou04
         Dim dlg As New RefKentouKaisetu
         dlg.ShowForm(m_hanteityep)
         dlg.Close()
+        dlg.Dispose()
     End Sub
 
     ''' <summary>

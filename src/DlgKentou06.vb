@@ -192,6 +192,7 @@ Public Class DlgKentou06
         Dim refform As New RefKentouKaisetu
         refform.ShowForm(Me.m_hanteityep)
         refform.Close()
+        refform.Dispose()
     End Sub
 
     Private Sub SprdMasado_CellClick(ByVal sender As Object, ByVal e As FarPoint.Win.Spread.CellClickEventArgs) Handles SprdMasado.CellClick

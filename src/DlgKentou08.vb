@@ -189,5 +189,6 @@ Public Class DlgKentou08
         Dim FRefKentou As New RefKentouKaisetu
         FRefKentou.ShowForm(m_hanteityep)
         FRefKentou.Close()
+        FRefKentou.Dispose()
     End Sub
 End Class

@@ -141,6 +141,7 @@ Public Class DlgKentou09
         referenceForm = New RefKentouKaisetu
         referenceForm.ShowForm(m_hanteityep)
         referenceForm.Close()
+        referenceForm.Dispose()
 
     End Sub
 

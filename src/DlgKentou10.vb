@@ -90,5 +90,6 @@ Public Class DlgKentou10
         Dim mguide As New RefKentouKaisetu
         mguide.ShowForm(m_hanteityep)
         mguide.Close()
+        mguide.Dispose()
     End Sub
 End Class

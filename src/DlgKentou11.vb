@@ -111,6 +111,7 @@ Public Class DlgKentou11
         Dim RefK As New RefKentouKaisetu
         RefK.ShowForm(m_hanteityep)
         RefK.Close()
+        RefK.Dispose()
     End Sub
 
 

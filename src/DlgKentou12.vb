@@ -193,5 +193,6 @@ Public Class DlgKentou12
         Dim dlgRefKentouKaisetu As New RefKentouKaisetu
         dlgRefKentouKaisetu.ShowForm(Me.m_hanteityep)
         dlgRefKentouKaisetu.Close()
+        dlgRefKentouKaisetu.Dispose()
     End Sub
 End Class

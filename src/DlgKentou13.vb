@@ -135,6 +135,7 @@ Public Class DlgKentou13
     Dim objRef As New RefKentouKaisetu
     objRef.ShowForm(m_hanteityep)
     objRef.Close()
+    objRef.Dispose()
 
   End Sub
 

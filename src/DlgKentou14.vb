@@ -183,6 +183,7 @@ Public Class DlgKentou14
         Dim Kentou As New RefKentouKaisetu
         Kentou.ShowForm(m_hanteityep)
         Kentou.Close()
+        Kentou.Dispose()
 
     End Sub
 End Class

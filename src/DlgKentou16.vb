@@ -181,6 +181,7 @@ Public Class DlgKentou16
 
         frm.ShowForm(m_hanteityep)
         frm.Close()
+        frm.Dispose()
 
     End Sub
 

@@ -163,6 +163,7 @@ Public Class DlgKentou17
 
         Call dlgKentouKaisetu.ShowForm(m_hanteityep)
         Call dlgKentouKaisetu.Close()
+        Call dlgKentouKaisetu.Dispose()
 
     End Sub
 End Class

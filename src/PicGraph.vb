@@ -213,6 +213,7 @@ Public Class PicGraph
         dlgRefKentouKaisetu = New RefKentouKaisetu
         dlgRefKentouKaisetu.ShowForm(m_hanteityep)
         dlgRefKentouKaisetu.Close()
+        dlgRefKentouKaisetu.Dispose()
         Exit Sub
 
     End Sub
