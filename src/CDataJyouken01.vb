@@ -168,7 +168,9 @@ Public Class CDataJyouken01
     End Property
 
     Function GetJyouken() As String
-        GetJyouken = "地山区分：" & Me.KubunString & "  切土高：" & Format(Me.Kirido, PFormat.Kiridodaka) & "(m)"
+        Dim wKirido As String = ""
+        If m_Kirido <> -1.0E+308 Then wKirido = Format(Me.Kirido, PFormat.Kiridodaka)
+        GetJyouken = "地山区分：" & Me.KubunString & "  切土高：" & wKirido & "(m)"
 
     End Function
 
