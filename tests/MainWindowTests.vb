@@ -28,7 +28,7 @@ Public Class MainWindowTests
         Return p
     End Function
 
-    ' ---- issue 6: flow buttons switch screens and keep the edits ----
+    ' ---- flow buttons switch screens and keep the edits ----
     <Fact>
     Public Sub SwitchingStepsKeepsTheEditsOfTheScreenLeft()
         Dim m = UI.NewProject()
@@ -53,7 +53,7 @@ Public Class MainWindowTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 5: the flow chart's layout ----
+    ' ---- the flow chart's layout ----
     <Fact>
     Public Sub FlowButtonsStackWithTheLineBetweenFirstAndLast()
         Dim m = UI.NewProject()
@@ -73,7 +73,7 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-    ' ---- issue 6: 名前を付けて保存, then the recent file loads it back equal ----
+    ' ---- 名前を付けて保存, then the recent file loads it back equal ----
     <Fact>
     Public Sub SavedProjectLoadsBackEqualFromRecentFiles()
         Dim file = TempProject("roundtrip")
@@ -113,7 +113,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' ---- issue 6: 上書き保存 and 開く ----
+    ' ---- 上書き保存 and 開く ----
     <Fact>
     Public Sub OverwriteSaveThenOpenDialogLoadsTheLatestSave()
         Dim file = TempProject("overwrite")
@@ -146,7 +146,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' ---- issue 6: recent files, newest first; a missing one says so ----
+    ' ---- recent files, newest first; a missing one says so ----
     <Fact>
     Public Sub RecentFilesPutTheNewestFirstAndReportAMissingFile()
         Dim first = TempProject("first"), second = TempProject("second")
@@ -179,7 +179,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' ---- issue 6: opening an old or unreadable file ----
+    ' ---- opening an old or unreadable file ----
     <Fact>
     Public Sub OldFileOpensWithANoticeAndAnUnreadableOneShowsItsMessage()
         Dim file = TempProject("old")
@@ -211,7 +211,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' ---- issue 6: unsaved changes are not dropped silently ----
+    ' ---- unsaved changes are not dropped silently ----
     <Fact>
     Public Sub NewOrCloseWithUnsavedChangesAsksAndCancelKeepsTheProject()
         Dim m = UI.NewProject()
@@ -232,7 +232,7 @@ Public Class MainWindowTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 6: an edit made after saving, on the same screen, still counts as unsaved ----
+    ' ---- an edit made after saving, on the same screen, still counts as unsaved ----
     <Fact>
     Public Sub EditAfterSavingOnTheSameScreenStillAsksToSave()
         Dim file = TempProject("aftersave")
@@ -257,7 +257,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' ---- issue 6: Help > バージョン情報 ----
+    ' ---- Help > バージョン情報 ----
     <Fact>
     Public Sub VersionDialogShowsTheProgramsVersion()
         Dim m = UI.NewProject()

@@ -26,7 +26,7 @@ End Class
 Public Class ScreenTests
     Inherits ScreenDriver
 
-    ' ---- issue 2: the tables SetDataInitTABLE fills ----
+    ' ---- the tables SetDataInitTABLE fills ----
     <Fact>
     Public Sub TablesListEachBooksChecksAndTheStandardSlopes()
         UI.Main()
@@ -50,7 +50,7 @@ Public Class ScreenTests
                End Sub)
     End Sub
 
-    ' ---- issue 5: clicking a book's rectangle ----
+    ' ---- clicking a book's rectangle ----
     <Fact>
     Public Sub ClickingABooksRectangleSelectsItAndMarksItsBorder()
         Dim m = UI.NewProject()
@@ -72,7 +72,7 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 3 / 6: the select button chooses the book that step 2 and 3 work on ----
+    ' ---- the select button chooses the book that step 2 and 3 work on ----
     <Fact>
     Public Sub SelectButtonChoosesTheBookTheNextStepsUse()
         Dim m = UI.NewProject()
@@ -91,7 +91,7 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 6: step 2 picks one standard slope row ----
+    ' ---- step 2 picks one standard slope row ----
     <Fact>
     Public Sub StandardSlopeRowIsAdoptedOneAtATimeAndReachesTheBook()
         Dim m = UI.NewProject()
@@ -128,7 +128,7 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 6: the 詳細検討 check decides whether step 3 can be opened ----
+    ' ---- the 詳細検討 check decides whether step 3 can be opened ----
     <Fact>
     Public Sub DetailedCheckEnablesStepThree()
         Dim m = UI.NewProject()
@@ -155,7 +155,7 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 4: step 3 lists the checks of the chosen book ----
+    ' ---- step 3 lists the checks of the chosen book ----
     <Fact>
     Public Sub CheckGridListsTheChosenBooksChecks()
         Dim m = UI.NewProject()
@@ -191,7 +191,7 @@ Public Class ScreenTests
         ClickCell(f.SprdMain, row, 0)
     End Sub
 
-    ' ---- issue 4: the adopt box of a row with a result ----
+    ' ---- the adopt box of a row with a result ----
     <Fact>
     Public Sub AdoptBoxChangesTheBookItemOnceAResultExists()
         Dim m = UI.NewProject()
@@ -219,7 +219,7 @@ Public Class ScreenTests
         Assert.Empty(UI.Unexpected)
     End Sub
 
-    ' ---- issue 4: the other books' checks ----
+    ' ---- the other books' checks ----
     <Fact>
     Public Sub OtherBooksPanelAdoptsAnotherBooksCheck()
         Dim m = UI.NewProject()
