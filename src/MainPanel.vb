@@ -152,7 +152,7 @@ Public Class MainPanel
         FlowBtnLayout.SetFlowchartLayout(mFlowBtnList)
 
         '工程／プロセスNOのボタンの色と選択線の設定
-        test(basMain.PDataMain)
+        SetFlowButtonEnabled(basMain.PDataMain)
         SetColorFlowButton()
 
         IsResize = True
@@ -166,13 +166,13 @@ Public Class MainPanel
     ' 工程／プロセスNOのボタンのEnable設定と色の設定
     Public Sub SetFlowButton(vdata As CDataMain)
 
-        test(vdata)
+        SetFlowButtonEnabled(vdata)
         SetColorFlowButton()
 
     End Sub
 
     ' 工程／プロセスNOのボタンのEnable設定
-    Private Sub test(vdata As CDataMain)
+    Private Sub SetFlowButtonEnabled(vdata As CDataMain)
 
         mFlowBtnList.Item(1).Enabled = True
         mFlowBtnList.Item(2).Enabled = True
@@ -296,7 +296,7 @@ Public Class MainPanel
         currentStep_ = index
 
         '工程／プロセスNOのボタンの色を設定
-        test(basMain.PDataMain)
+        SetFlowButtonEnabled(basMain.PDataMain)
         SetColorFlowButton()
 
     End Sub
@@ -881,7 +881,7 @@ L0:
 
 
         '工程／プロセスNOのボタンの色を設定
-        test(basMain.PDataMain)
+        SetFlowButtonEnabled(basMain.PDataMain)
         SetColorFlowButton()
 
     End Sub
