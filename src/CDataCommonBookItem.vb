@@ -699,9 +699,9 @@ Public Class CDataCommonBookItem
     ''' replaces one position. Both must be valid indices, and equal indices leave the list
     ''' unchanged.
     ''' </summary>
-    Public Sub testChange(ByVal data1 As Integer, ByVal data2 As Integer)
-        Dim data As New CDataKekkaItem
-        Dim data12 As New CDataKekkaItem
+    Public Sub SwapKekkaItems(ByVal data1 As Integer, ByVal data2 As Integer)
+        Dim data As CDataKekkaItem
+        Dim data12 As CDataKekkaItem
         data = mKekkaList(data1)
         data12 = mKekkaList(data2)
         mKekkaList.Insert(data1, data12)

@@ -215,7 +215,7 @@ Public Class frmKoubaiList
         If wRowIdx > 0 Then
             ' Swaps the items, moves the active cell, then SetData redraws every row in the new
             ' order.
-            mBookItem.testChange(wRowIdx, wRowIdx - 1)
+            mBookItem.SwapKekkaItems(wRowIdx, wRowIdx - 1)
             SprdList.ActiveSheet.SetActiveCell(wRowIdx - 1, SprdList.ActiveSheet.ActiveColumnIndex)
             Call SetData()
         End If
@@ -228,7 +228,7 @@ Public Class frmKoubaiList
         If wRowIdx = -1 Then Exit Sub
 
         If wRowIdx <> SprdList.ActiveSheet.RowCount - 1 Then
-            mBookItem.testChange(wRowIdx, wRowIdx + 1)
+            mBookItem.SwapKekkaItems(wRowIdx, wRowIdx + 1)
             SprdList.ActiveSheet.SetActiveCell(wRowIdx + 1, SprdList.ActiveSheet.ActiveColumnIndex)
             Call SetData()
         End If
