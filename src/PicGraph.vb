@@ -120,7 +120,7 @@ Public Class PicGraph
     '　機能：
     '　備考：
     '-------------------------------------------------------------------------------
-    Private Sub DlgKentou15_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PicGraph_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Setting CmbKubun.SelectedIndex below raises SelectedIndexChanged. IsLoad keeps that
         ' handler from writing back and redrawing, because Load redraws once at its end.

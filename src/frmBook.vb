@@ -52,7 +52,7 @@ Public Class frmBook
             IsChangedData = False
         End If
     End Function
-    Private Sub frmGenba_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Top = 0
         Me.Left = 0
         SetDefaultFormSize(Me)

@@ -94,7 +94,7 @@ Public Class frmKentouMainBook
     ''' <summary>
     ''' フォームがロードされる際の処理
     ''' </summary>
-    Private Sub frmGenba_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmKentouMainBook_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Order matters below. The rows and index lists must exist, and Lblbook1Index and
         ' Lblbook2Index must be set, before SetData reads them.
         Me.IsLoad = True

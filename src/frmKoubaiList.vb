@@ -101,7 +101,7 @@ Public Class frmKoubaiList
 
     End Sub
    
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmKoubaiList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Top = 0
         Me.Left = 0
 
