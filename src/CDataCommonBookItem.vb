@@ -62,7 +62,7 @@ Public Class CDataCommonBookItem
         m_IsSubBook = False
 
         '決定勾配を--------------------------------------------------
-        m_KetteiKoubai = -1.0E+308
+        m_KetteiKoubai = DBLNULL
         '-----------------------------------------------------------
         Call mPrintOption.InitData()
 
@@ -538,7 +538,7 @@ Public Class CDataCommonBookItem
                     'メイン項目変更
                     If NoriTableIndex = -1 Then
                         data.KekkaKoubai = ""
-                        data.minKoubai = -1.0E+308
+                        data.minKoubai = DBLNULL
                     Else
                         If data.KekkaKoubai <> basTable.BaseNorikoubaiReportTBL(NoriTableIndex).KoubaiString Then
                             data.KekkaKoubai = basTable.BaseNorikoubaiReportTBL(NoriTableIndex).KoubaiString
@@ -567,7 +567,7 @@ Public Class CDataCommonBookItem
                     data.minKoubai = basTable.BaseNorikoubaiReportTBL(NoriTableIndex).minKoubai
                 Else
                     data.KekkaKoubai = ""
-                    data.minKoubai = -1.0E+308
+                    data.minKoubai = DBLNULL
                 End If
 
 

@@ -21,7 +21,7 @@ Public Class CDataJyouken01
 
         Me.m_KubunIndex = -1
 
-        Me.m_Kirido = -1.0E+308
+        Me.m_Kirido = DBLNULL
 
         '適用範囲初期値の設定--------------------------------------
         'Ⅰ型
@@ -35,26 +35,26 @@ Public Class CDataJyouken01
         mKiridoRange(2, 0).maxValue = 15.1
         mKiridoRange(3, 0).minValue = 15.2
         mKiridoRange(3, 0).maxValue = 19.2
-        mKiridoRange(4, 0).minValue = -1.0E+308
-        mKiridoRange(4, 0).maxValue = -1.0E+308
+        mKiridoRange(4, 0).minValue = DBLNULL
+        mKiridoRange(4, 0).maxValue = DBLNULL
 
 
         'Ⅱ型
-        mKiridoRange(0, 1).minValue = -1.0E+308
-        mKiridoRange(0, 1).maxValue = -1.0E+308
+        mKiridoRange(0, 1).minValue = DBLNULL
+        mKiridoRange(0, 1).maxValue = DBLNULL
         mKiridoRange(1, 1).minValue = 0.1
         mKiridoRange(1, 1).maxValue = 7.1
         mKiridoRange(2, 1).minValue = 7.2
         mKiridoRange(2, 1).maxValue = 9.2
         mKiridoRange(3, 1).minValue = 9.3
         mKiridoRange(3, 1).maxValue = 18.4
-        mKiridoRange(4, 1).minValue = -1.0E+308
-        mKiridoRange(4, 1).maxValue = -1.0E+308
+        mKiridoRange(4, 1).minValue = DBLNULL
+        mKiridoRange(4, 1).maxValue = DBLNULL
         'Ⅲ型
-        mKiridoRange(0, 2).minValue = -1.0E+308
-        mKiridoRange(0, 2).maxValue = -1.0E+308
-        mKiridoRange(1, 2).minValue = -1.0E+308
-        mKiridoRange(1, 2).maxValue = -1.0E+308
+        mKiridoRange(0, 2).minValue = DBLNULL
+        mKiridoRange(0, 2).maxValue = DBLNULL
+        mKiridoRange(1, 2).minValue = DBLNULL
+        mKiridoRange(1, 2).maxValue = DBLNULL
         mKiridoRange(2, 2).minValue = 0.1
         mKiridoRange(2, 2).maxValue = 4.3
         mKiridoRange(3, 2).minValue = 4.4
@@ -132,7 +132,7 @@ Public Class CDataJyouken01
         ' 2 to 4.
         Dim cnt As Integer
         For ii = 0 To KOUBAI_COUNT
-            If (mKiridoRange(ii, Me.m_KubunIndex).minValue <> -1.0E+308) And (mKiridoRange(ii, Me.m_KubunIndex).maxValue <> -1.0E+308) Then
+            If (mKiridoRange(ii, Me.m_KubunIndex).minValue <> DBLNULL) And (mKiridoRange(ii, Me.m_KubunIndex).maxValue <> DBLNULL) Then
                 MinCollect.Add(mKiridoRange(ii, Me.m_KubunIndex).minValue)
                 MaxCollect.Add(mKiridoRange(ii, Me.m_KubunIndex).maxValue)
                 koubaiCollect.Add(mKoubaiRange(ii))
@@ -169,7 +169,7 @@ Public Class CDataJyouken01
 
     Function GetJyouken() As String
         Dim wKirido As String = ""
-        If m_Kirido <> -1.0E+308 Then wKirido = Format(Me.Kirido, PFormat.Kiridodaka)
+        If m_Kirido <> DBLNULL Then wKirido = Format(Me.Kirido, PFormat.Kiridodaka)
         GetJyouken = "地山区分：" & Me.KubunString & "  切土高：" & wKirido & "(m)"
 
     End Function
@@ -185,7 +185,7 @@ Public Class CDataJyouken01
 
         GetKiridoIndex = -1
 
-        If m_KubunIndex = -1 Or m_Kirido = -1.0E+308 Then
+        If m_KubunIndex = -1 Or m_Kirido = DBLNULL Then
             Exit Function
         End If
 
@@ -249,13 +249,13 @@ Public Class CDataJyouken01
     ''' 1.0. When class or height is unset it returns an empty string and leaves ErrNo and minValue
     ''' as passed. ErrNo is only ever set to 1, so callers should pass 0.
     ''' </summary>
-    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = DBLNULL) As String
 
         GetKoubai = ""
         Dim mStrPtn As String
 
         mStrPtn = ""
-        If m_KubunIndex = -1 Or m_Kirido = -1.0E+308 Then
+        If m_KubunIndex = -1 Or m_Kirido = DBLNULL Then
             Exit Function
         End If
 

@@ -111,7 +111,7 @@
     '
     '　勾配取得
     '
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         ' minValue is written only on a match. Otherwise it keeps the caller's value, or -1.0E+308
         ' when the argument is omitted. On a match it takes the larger figure of the range, e.g.
         ' "1：0.8～1：1.2" gives 1.2.

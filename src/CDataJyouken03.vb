@@ -47,7 +47,7 @@
     '
     '　勾配取得
     '
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         GetKoubai = ""
         ' Unset returns "" and leaves minValue as the caller passed it.
         If m_WakimizuIndex = -1 Then

@@ -26,20 +26,20 @@
         mKiridoRange(2, 0).maxValue = 30
         ' Class 0 has only three bands. Rows 3 and 4 carry the marker in both fields, so
         ' RangeKubun skips them and their gradient text is "".
-        mKiridoRange(3, 0).minValue = -1.0E+308
-        mKiridoRange(3, 0).maxValue = -1.0E+308
-        mKiridoRange(4, 0).minValue = -1.0E+308
-        mKiridoRange(4, 0).maxValue = -1.0E+308
+        mKiridoRange(3, 0).minValue = DBLNULL
+        mKiridoRange(3, 0).maxValue = DBLNULL
+        mKiridoRange(4, 0).minValue = DBLNULL
+        mKiridoRange(4, 0).maxValue = DBLNULL
         mminKoubai(0, 0).minValue = 1.0
         mminKoubai(0, 0).maxValue = 1.2
         mminKoubai(1, 0).minValue = 1.2
         mminKoubai(1, 0).maxValue = 1.5
         mminKoubai(2, 0).minValue = 1.5
         mminKoubai(2, 0).maxValue = 1.8
-        mminKoubai(3, 0).minValue = -1.0E+308
-        mminKoubai(3, 0).maxValue = -1.0E+308
-        mminKoubai(4, 0).minValue = -1.0E+308
-        mminKoubai(4, 0).maxValue = -1.0E+308
+        mminKoubai(3, 0).minValue = DBLNULL
+        mminKoubai(3, 0).maxValue = DBLNULL
+        mminKoubai(4, 0).minValue = DBLNULL
+        mminKoubai(4, 0).maxValue = DBLNULL
         mKiridoRange(0, 1).minValue = 0
         mKiridoRange(0, 1).maxValue = 10
         mKiridoRange(1, 1).minValue = 10
@@ -48,8 +48,8 @@
         mKiridoRange(2, 1).maxValue = 30
         mKiridoRange(3, 1).minValue = 30
         mKiridoRange(3, 1).maxValue = 50
-        mKiridoRange(4, 1).minValue = -1.0E+308
-        mKiridoRange(4, 1).maxValue = -1.0E+308
+        mKiridoRange(4, 1).minValue = DBLNULL
+        mKiridoRange(4, 1).maxValue = DBLNULL
         mminKoubai(0, 1).minValue = 0.6
         mminKoubai(0, 1).maxValue = 0.8
         mminKoubai(1, 1).minValue = 0.8
@@ -58,8 +58,8 @@
         mminKoubai(2, 1).maxValue = 1.2
         mminKoubai(3, 1).minValue = 1.2
         mminKoubai(3, 1).maxValue = 1.5
-        mminKoubai(4, 1).minValue = -1.0E+308
-        mminKoubai(4, 1).maxValue = -1.0E+308
+        mminKoubai(4, 1).minValue = DBLNULL
+        mminKoubai(4, 1).maxValue = DBLNULL
         mKiridoRange(0, 2).minValue = 0
         mKiridoRange(0, 2).maxValue = 10
         mKiridoRange(1, 2).minValue = 10
@@ -70,7 +70,7 @@
         mKiridoRange(3, 2).maxValue = 50
         mKiridoRange(4, 2).minValue = 50
         ' A real minValue with the marker as maxValue is an open-ended band, here 50 m and up.
-        mKiridoRange(4, 2).maxValue = -1.0E+308
+        mKiridoRange(4, 2).maxValue = DBLNULL
         mminKoubai(0, 2).minValue = 0.4
         mminKoubai(0, 2).maxValue = 0.6
         mminKoubai(1, 2).minValue = 0.6
@@ -87,28 +87,28 @@
         ' Class 3 uses wider bands: 0-10, 10-30, then 30 and up.
         mKiridoRange(1, 3).maxValue = 30
         mKiridoRange(2, 3).minValue = 30
-        mKiridoRange(2, 3).maxValue = -1.0E+308
-        mKiridoRange(3, 3).minValue = -1.0E+308
-        mKiridoRange(3, 3).maxValue = -1.0E+308
-        mKiridoRange(4, 3).minValue = -1.0E+308
-        mKiridoRange(4, 3).maxValue = -1.0E+308
+        mKiridoRange(2, 3).maxValue = DBLNULL
+        mKiridoRange(3, 3).minValue = DBLNULL
+        mKiridoRange(3, 3).maxValue = DBLNULL
+        mKiridoRange(4, 3).minValue = DBLNULL
+        mKiridoRange(4, 3).maxValue = DBLNULL
         mminKoubai(0, 3).minValue = 0.3
         mminKoubai(0, 3).maxValue = 0.4
         mminKoubai(1, 3).minValue = 0.4
         mminKoubai(1, 3).maxValue = 0.6
         mminKoubai(2, 3).minValue = 0.6
         mminKoubai(2, 3).maxValue = 0.8
-        mminKoubai(3, 3).minValue = -1.0E+308
-        mminKoubai(3, 3).maxValue = -1.0E+308
-        mminKoubai(4, 3).minValue = -1.0E+308
-        mminKoubai(4, 3).maxValue = -1.0E+308
+        mminKoubai(3, 3).minValue = DBLNULL
+        mminKoubai(3, 3).maxValue = DBLNULL
+        mminKoubai(4, 3).minValue = DBLNULL
+        mminKoubai(4, 3).maxValue = DBLNULL
         '勾配文字列作成
         For i As Integer = 0 To 3
             For j As Integer = 0 To 4
                 ' A cell with the marker in both fields gets "". Otherwise both ends are written,
                 ' e.g. cell (0,0) with 1.0 and 1.2 gives "1：" 1.0 "～1：" 1.2, each formatted by
                 ' PFormat.Koubai.
-                If mminKoubai(j, i).minValue = -1.0E+308 And mminKoubai(j, i).maxValue = -1.0E+308 Then
+                If mminKoubai(j, i).minValue = DBLNULL And mminKoubai(j, i).maxValue = DBLNULL Then
                     mKoubaiRange(j, i) = ""
                 Else
                     mKoubaiRange(j, i) = "1：" & Format(mminKoubai(j, i).minValue, PFormat.Koubai) & "～1：" & _
@@ -158,7 +158,7 @@
         ' grow together, one item per existing band, so item n of each belongs to the same band.
         ' An open band adds -1.0E+308 as its maximum.
         For i As Integer = 0 To 4
-            If mKiridoRange(i, m_KubunIndex).minValue <> -1.0E+308 Or mKiridoRange(i, m_KubunIndex).maxValue <> -1.0E+308 Then
+            If mKiridoRange(i, m_KubunIndex).minValue <> DBLNULL Or mKiridoRange(i, m_KubunIndex).maxValue <> DBLNULL Then
                 MinCollect.Add(mKiridoRange(i, m_KubunIndex).minValue)
                 MaxCollect.Add(mKiridoRange(i, m_KubunIndex).maxValue)
                 koubaiCollect.Add(mKoubaiRange(i, m_KubunIndex))
@@ -244,7 +244,7 @@
         End If
         Range = Format(mKiridoRange(KiridoIndex, KubunIndex).minValue, PFormat.Kiridodaka) & "～"
             ' An open band prints only its lower end, e.g. class 2 band 4 gives "50～".
-            If mKiridoRange(KiridoIndex, KubunIndex).maxValue <> -1.0E+308 Then
+            If mKiridoRange(KiridoIndex, KubunIndex).maxValue <> DBLNULL Then
                 Range = Range & Format(mKiridoRange(KiridoIndex, KubunIndex).maxValue, PFormat.Kiridodaka)
             End If
         GetJyouken = "岩質区分：" & KubunString & "  切土高(m)：" & Range
@@ -252,7 +252,7 @@
     '
     '　勾配取得
     '
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         GetKoubai = ""
         ' A band that does not exist for the class returns "" and sets minValue to -1.0E+308.
         If m_KubunIndex = -1 Or m_KiridoIndex = -1 Then

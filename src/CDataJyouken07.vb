@@ -22,7 +22,7 @@
         mKiridoRange(1).maxValue = 20
         mKiridoRange(2).minValue = 20
         ' Last band is open-ended: 20 m and up.
-        mKiridoRange(2).maxValue = -1.0E+308
+        mKiridoRange(2).maxValue = DBLNULL
         ' Only minValue is filled. maxValue stays 0 and is not read, and the gradient text is
         ' open-ended, e.g. band 2 class 1 gives "1：" 1.0 "～".
         mMinKoubai(0, 0).minValue = 0.5
@@ -94,7 +94,7 @@
     Public Sub RangeKubun(ByVal MinCollect As Collection, ByVal MaxCollect As Collection, ByVal koubaiCollect As Collection)
         ' Every band has a real minValue, so all three are always added. KubunIndex must be 0-3.
         For i As Integer = 0 To 2
-            If mKiridoRange(i).minValue <> -1.0E+308 Or mKiridoRange(i).maxValue <> -1.0E+308 Then
+            If mKiridoRange(i).minValue <> DBLNULL Or mKiridoRange(i).maxValue <> DBLNULL Then
                 MinCollect.Add(mKiridoRange(i).minValue)
                 MaxCollect.Add(mKiridoRange(i).maxValue)
                 koubaiCollect.Add(mKoubaiRange(i, m_KubunIndex))
@@ -125,7 +125,7 @@
             Exit Function
         End If
         Range = Format(mKiridoRange(KiridoIndex).minValue, PFormat.Kiridodaka) & "～"
-        If mKiridoRange(KiridoIndex).maxValue <> -1.0E+308 Then
+        If mKiridoRange(KiridoIndex).maxValue <> DBLNULL Then
             Range = Range & Format(mKiridoRange(KiridoIndex).maxValue, PFormat.Kiridodaka)
         Else
             ' An open band ends with a space instead of an upper value.
@@ -139,7 +139,7 @@
     '
     '　勾配取得
     '
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         GetKoubai = ""
         If m_KubunIndex = -1 Or m_KiridoIndex = -1 Then
             Exit Function

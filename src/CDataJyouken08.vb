@@ -21,7 +21,7 @@
         mKiridoRange(1).minValue = 10
         mKiridoRange(1).maxValue = 20
         mKiridoRange(2).minValue = 20
-        mKiridoRange(2).maxValue = -1.0E+308
+        mKiridoRange(2).maxValue = DBLNULL
         ' Columns: 0 ⅠA, 1 ⅠB, 2 ⅡA, 3 ⅡB, 4 Ⅲ. RangeKubun and GetKoubai map the indexes to
         ' columns in this order. Only minValue is filled and the text is open-ended.
         mMinKoubai(0, 0).minValue = 1.2
@@ -164,7 +164,7 @@
         End Select
         ' Every band has a real minValue, so all three are always added.
         For i As Integer = 0 To 2
-            If mKiridoRange(i).minValue <> -1.0E+308 Or mKiridoRange(i).maxValue <> -1.0E+308 Then
+            If mKiridoRange(i).minValue <> DBLNULL Or mKiridoRange(i).maxValue <> DBLNULL Then
                 MinCollect.Add(mKiridoRange(i).minValue)
                 MaxCollect.Add(mKiridoRange(i).maxValue)
                 koubaiCollect.Add(mKoubaiRange(i, Kubunindex))
@@ -179,7 +179,7 @@
             Exit Function
         End If
         Range = Format(mKiridoRange(KiridoIndex).minValue, PFormat.Kiridodaka) & "～"
-        If mKiridoRange(KiridoIndex).maxValue <> -1.0E+308 Then
+        If mKiridoRange(KiridoIndex).maxValue <> DBLNULL Then
             Range = Range & Format(mKiridoRange(KiridoIndex).maxValue, PFormat.Kiridodaka)
         Else
             Range = Range & " "
@@ -190,7 +190,7 @@
     '
     '　勾配取得
     '
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         GetKoubai = ""
         ' Kubun2 may stay -1 when Kubun1 is 2, since Ⅲ has a single column.
         If m_Kubun1Index = -1 Or (m_Kubun1Index <> 2 And m_Kubun2Index = -1) Or _

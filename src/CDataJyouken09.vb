@@ -7,7 +7,7 @@ Public Class CDataJyouken09
 
 
     Public Sub InitData()
-        m_daseihasokudo = -1.0E+308
+        m_daseihasokudo = DBLNULL
     End Sub
 
     Public Sub New()
@@ -42,7 +42,7 @@ Public Class CDataJyouken09
     Public Function GetJyouken() As String
         Dim strJyouken As String = ""
 
-        If m_daseihasokudo = -1.0E+308 Then
+        If m_daseihasokudo = DBLNULL Then
             Return strJyouken
         End If
 
@@ -55,13 +55,13 @@ Public Class CDataJyouken09
     ''' Returns "" when no velocity is set, leaving ErrNo and minValue untouched. ErrNo is only ever
     ''' set to 1, never cleared, so callers must pass 0.
     ''' </summary>
-    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = DBLNULL) As String
         Dim strRet As String = ""
         Dim strJyouken As String = ""
 
         strJyouken = ""
 
-        If m_daseihasokudo = -1.0E+308 Then
+        If m_daseihasokudo = DBLNULL Then
             Return strRet
         End If
 

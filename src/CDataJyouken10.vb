@@ -7,7 +7,7 @@ Public Class CDataJyouken10
 
 
     Public Sub InitData()
-        m_KiretuKeisuu = -1.0E+308
+        m_KiretuKeisuu = DBLNULL
     End Sub
 
     Public Sub New()
@@ -42,7 +42,7 @@ Public Class CDataJyouken10
     Public Function GetJyouken() As String
         Dim strJyouken As String = ""
 
-        If KiretuKeisuu = -1.0E+308 Then
+        If KiretuKeisuu = DBLNULL Then
             Return strJyouken
         End If
 
@@ -54,13 +54,13 @@ Public Class CDataJyouken10
     ''' Returns "" when no coefficient is set. ErrNo is only ever set to 1, never reset, so callers
     ''' must pass 0. On error, minValue keeps the caller's value.
     ''' </summary>
-    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = DBLNULL) As String
         Dim strRet As String = ""
         Dim strJyouken As String = ""
 
         strJyouken = ""
 
-        If m_KiretuKeisuu = -1.0E+308 Then
+        If m_KiretuKeisuu = DBLNULL Then
             Return strRet
         End If
 

@@ -79,7 +79,7 @@ Public Class CDataJyouken11
         Return retString
     End Function
 
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         Dim strRet As String = ""
         Dim strJyouken As String = ""
 

@@ -33,7 +33,7 @@ Public Class CDataJyouken12
         mKiridoRange(1).maxValue = 20
         mKiridoRange(2).minValue = 20
         ' A maxValue of -1.0E+308 makes the last band open-ended, covering 20 m and over.
-        mKiridoRange(2).maxValue = -1.0E+308
+        mKiridoRange(2).maxValue = DBLNULL
 
         ' mMinKoubai is indexed by (cut height band, class column). The columns are 0 ⅠA, 1 ⅠB, 2
         ' ⅡA, 3 ⅡB and 4 Ⅲ.
@@ -149,7 +149,7 @@ Public Class CDataJyouken12
         For i = 0 To 2
             ' A band whose bounds are both -1.0E+308 is left out. All three bands are filled here,
             ' so each collection gets three entries.
-            If mKiridoRange(i).minValue = -1.0E+308 And mKiridoRange(i).maxValue = -1.0E+308 Then
+            If mKiridoRange(i).minValue = DBLNULL And mKiridoRange(i).maxValue = DBLNULL Then
             Else
                 MinCollect.Add(mKiridoRange(i).minValue)
                 MaxCollect.Add(mKiridoRange(i).maxValue)
@@ -193,7 +193,7 @@ Public Class CDataJyouken12
 
         strKiridodaka = Format(mKiridoRange(KiridoIndex).minValue, PFormat.Kiridodaka) & "～"
         ' An open-ended band ends in "～ " with a trailing space.
-        If mKiridoRange(KiridoIndex).maxValue <> -1.0E+308 Then
+        If mKiridoRange(KiridoIndex).maxValue <> DBLNULL Then
             strKiridodaka = strKiridodaka & Format(mKiridoRange(KiridoIndex).maxValue, PFormat.Kiridodaka)
         Else
             strKiridodaka = strKiridodaka & " "
@@ -206,7 +206,7 @@ Public Class CDataJyouken12
         Return retString
     End Function
 
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         Dim strRet As String = ""
         Dim strJyouken As String = ""
 

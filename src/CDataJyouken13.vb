@@ -26,7 +26,7 @@ Public Class CDataJyouken13
         mKiridoRange(1).minValue = 10
         mKiridoRange(1).maxValue = 20
         mKiridoRange(2).minValue = 20
-        mKiridoRange(2).maxValue = -1.0E+308
+        mKiridoRange(2).maxValue = DBLNULL
 
         ' The table is indexed by (cut height band, KubunIndex). Class 0 needs 1：0.5 at every
         ' height.
@@ -104,7 +104,7 @@ Public Class CDataJyouken13
 
         For i = 0 To 2
             ' No band here has both bounds at -1.0E+308, so three entries are always added.
-            If mKiridoRange(i).minValue = -1.0E+308 And mKiridoRange(i).maxValue = -1.0E+308 Then
+            If mKiridoRange(i).minValue = DBLNULL And mKiridoRange(i).maxValue = DBLNULL Then
             Else
                 MinCollect.Add(mKiridoRange(i).minValue)
                 MaxCollect.Add(mKiridoRange(i).maxValue)
@@ -142,7 +142,7 @@ Public Class CDataJyouken13
 
         strKiridodaka = Format(mKiridoRange(KiridoIndex).minValue, PFormat.Kiridodaka) & "～"
         ' The open-ended top band ends with "～" and no upper figure.
-        If mKiridoRange(KiridoIndex).maxValue <> -1.0E+308 Then
+        If mKiridoRange(KiridoIndex).maxValue <> DBLNULL Then
             strKiridodaka = strKiridodaka & Format(mKiridoRange(KiridoIndex).maxValue, PFormat.Kiridodaka)
         End If
 
@@ -153,7 +153,7 @@ Public Class CDataJyouken13
         Return retString
     End Function
 
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         Dim strRet As String = ""
         Dim strJyouken As String = ""
 

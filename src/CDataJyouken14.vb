@@ -26,7 +26,7 @@ Public Class CDataJyouken14
         mKiridoRange(1).minValue = 10
         mKiridoRange(1).maxValue = 20
         mKiridoRange(2).minValue = 20
-        mKiridoRange(2).maxValue = -1.0E+308
+        mKiridoRange(2).maxValue = DBLNULL
 
         mMinKoubai(0, 0).minValue = 0.2
         mMinKoubai(1, 0).minValue = 0.2
@@ -48,12 +48,12 @@ Public Class CDataJyouken14
         ' gradient text.
         mMinKoubai(0, 4).minValue = 0.9
         mMinKoubai(1, 4).minValue = 1.2
-        mMinKoubai(2, 4).minValue = -1.0E+308
+        mMinKoubai(2, 4).minValue = DBLNULL
 
         For j = 0 To 4
             For i = 0 To 2
                 ' Entries holding -1.0E+308 become "" so the sentinel is never formatted.
-                If mMinKoubai(i, j).minValue = -1.0E+308 Then
+                If mMinKoubai(i, j).minValue = DBLNULL Then
                     mKoubaiRange(i, j) = ""
                 Else
                     mKoubaiRange(i, j) = "1：" & Format(mMinKoubai(i, j).minValue, PFormat.Koubai) & "～"
@@ -154,7 +154,7 @@ Public Class CDataJyouken14
         End If
 
         strKiridodaka = Format(mKiridoRange(KiridoIndex).minValue, PFormat.Kiridodaka) & "～"
-        If mKiridoRange(KiridoIndex).maxValue <> -1.0E+308 Then
+        If mKiridoRange(KiridoIndex).maxValue <> DBLNULL Then
             strKiridodaka = strKiridodaka & Format(mKiridoRange(KiridoIndex).maxValue, PFormat.Kiridodaka)
         End If
 
@@ -170,7 +170,7 @@ Public Class CDataJyouken14
         Return retString
     End Function
 
-    Public Function GetKoubai(Optional ByRef minValue As Double = -1.0E+308) As String
+    Public Function GetKoubai(Optional ByRef minValue As Double = DBLNULL) As String
         Dim retString As String = ""
         Dim strJyouken As String = ""
 

@@ -32,7 +32,7 @@ Imports VB = Microsoft.VisualBasic
         ' -1 and -1.0E+308 mark "not entered". GetKiridoIndex and GetKoubai return early on either
         ' one.
         m_KubunIndex = -1                       '区分インデックス
-        m_Kirido = -1.0E+308                    '切取高
+        m_Kirido = DBLNULL                    '切取高
 
         '岩質区分範囲
         mKiridoRange(0, 0).minValue = 0.1
@@ -43,24 +43,24 @@ Imports VB = Microsoft.VisualBasic
         mKiridoRange(1, 0).maxValue = 19.6
         mKiridoRange(2, 0).minValue = 19.7
         mKiridoRange(2, 0).maxValue = 42.7
-        mKiridoRange(3, 0).minValue = -1.0E+308
-        mKiridoRange(3, 0).maxValue = -1.0E+308
-        mKiridoRange(4, 0).minValue = -1.0E+308
-        mKiridoRange(4, 0).maxValue = -1.0E+308
+        mKiridoRange(3, 0).minValue = DBLNULL
+        mKiridoRange(3, 0).maxValue = DBLNULL
+        mKiridoRange(4, 0).minValue = DBLNULL
+        mKiridoRange(4, 0).maxValue = DBLNULL
 
-        mKiridoRange(0, 1).minValue = -1.0E+308
-        mKiridoRange(0, 1).maxValue = -1.0E+308
+        mKiridoRange(0, 1).minValue = DBLNULL
+        mKiridoRange(0, 1).maxValue = DBLNULL
         mKiridoRange(1, 1).minValue = 0.1
         mKiridoRange(1, 1).maxValue = 9.7
         mKiridoRange(2, 1).minValue = 9.8
         mKiridoRange(2, 1).maxValue = 18.7
         mKiridoRange(3, 1).minValue = 18.8
         mKiridoRange(3, 1).maxValue = 36.4
-        mKiridoRange(4, 1).minValue = -1.0E+308
-        mKiridoRange(4, 1).maxValue = -1.0E+308
+        mKiridoRange(4, 1).minValue = DBLNULL
+        mKiridoRange(4, 1).maxValue = DBLNULL
 
-        mKiridoRange(0, 2).minValue = -1.0E+308
-        mKiridoRange(0, 2).maxValue = -1.0E+308
+        mKiridoRange(0, 2).minValue = DBLNULL
+        mKiridoRange(0, 2).maxValue = DBLNULL
         mKiridoRange(1, 2).minValue = 0.1
         mKiridoRange(1, 2).maxValue = 4.4
         mKiridoRange(2, 2).minValue = 4.5
@@ -145,7 +145,7 @@ Imports VB = Microsoft.VisualBasic
         ' -1.0E+308 are skipped, so the three collections hold only this class's bands, in row
         ' order and of equal length.
         For wIndex As Integer = 0 To 4
-            If mKiridoRange(wIndex, m_KubunIndex).minValue = -1.0E+308 Or mKiridoRange(wIndex, m_KubunIndex).maxValue = -1.0E+308 Then
+            If mKiridoRange(wIndex, m_KubunIndex).minValue = DBLNULL Or mKiridoRange(wIndex, m_KubunIndex).maxValue = DBLNULL Then
                 Continue For
             End If
             MinCollect.Add(mKiridoRange(wIndex, m_KubunIndex).minValue)
@@ -165,7 +165,7 @@ Imports VB = Microsoft.VisualBasic
     '適用条件（勾配範囲）取得 （計画・検討シート）
     Function GetJyouken() As String
         Dim wKirido As String = ""
-        If m_Kirido <> -1.0E+308 Then wKirido = Format(Kirido, PFormat.Kiridodaka)
+        If m_Kirido <> DBLNULL Then wKirido = Format(Kirido, PFormat.Kiridodaka)
         GetJyouken = "岩質区分：" & KubunString & "  切土高：" & wKirido & "(m)"
     End Function
 
@@ -177,7 +177,7 @@ Imports VB = Microsoft.VisualBasic
         ' is the 1-based item in its collections. -1 means unset or no band matched.
         GetKiridoIndex = -1
 
-        If m_KubunIndex = -1 Or m_Kirido = -1.0E+308 Then
+        If m_KubunIndex = -1 Or m_Kirido = DBLNULL Then
             Exit Function
         End If
 
@@ -215,13 +215,13 @@ Imports VB = Microsoft.VisualBasic
         End Select
     End Function
     '勾配範囲取得
-    Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = -1.0E+308) As String
+    Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = DBLNULL) As String
 
         ' Returns "" and leaves ErrNo and minValue untouched when the class or height is unset.
         GetKoubai = ""
         Dim wKoubai As String = ""
 
-        If m_KubunIndex = -1 Or m_Kirido = -1.0E+308 Then
+        If m_KubunIndex = -1 Or m_Kirido = DBLNULL Then
             Exit Function
         End If
 

@@ -15,9 +15,9 @@ Imports VB = Microsoft.VisualBasic
 
     Sub InitData()
         '土質強度定数
-        m_Thita = -1.0E+308
-        m_Alpha = -1.0E+308
-        m_AlphaDash = -1.0E+308
+        m_Thita = DBLNULL
+        m_Alpha = DBLNULL
+        m_AlphaDash = DBLNULL
     End Sub
 
     Sub New()
@@ -67,19 +67,19 @@ Imports VB = Microsoft.VisualBasic
     '適用条件（勾配範囲）取得 （帳票用）
     Function GetJyouken() As String
         GetJyouken = ""
-        If Thita = -1.0E+308 Or Alpha = -1.0E+308 Then
+        If Thita = DBLNULL Or Alpha = DBLNULL Then
             Exit Function
         End If
         GetJyouken = "θ：" & Thita & "(°)" & " α：" & Alpha & "(°)"
     End Function
 
     '勾配範囲取得
-    Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = -1.0E+308) As String
+    Function GetKoubai(Optional ByRef ErrNo As Integer = 0, Optional ByRef minValue As Double = DBLNULL) As String
         Dim wKoubai As String
 
         GetKoubai = ""
         wKoubai = ""
-        If m_Thita = -1.0E+308 Or m_Alpha = -1.0E+308 Then
+        If m_Thita = DBLNULL Or m_Alpha = DBLNULL Then
             Exit Function
         End If
 

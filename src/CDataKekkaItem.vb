@@ -26,7 +26,7 @@ Imports VB = Microsoft.VisualBasic
         m_HanteiType = -1
         m_Jyouken = ""
         m_KekkaKoubai = ""
-        m_minKoubai = -1.0E+308
+        m_minKoubai = DBLNULL
     End Sub
 
     Sub New()

@@ -23,7 +23,7 @@ Imports VB = Microsoft.VisualBasic
         m_KekkaKoubai = ""
         ' -1.0E+308 is the same unset marker as the minValue default of the GetKoubai methods, so
         ' a minValue the lookup left at its default can be stored as it is.
-        m_minKoubai = -1.0E+308
+        m_minKoubai = DBLNULL
     End Sub
 
     Sub New()

@@ -29,7 +29,7 @@ Public Class DlgKentou03
 
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' 入力チェック
-        If mJyouken.GetKoubai(-1.0E+308) = "" Then
+        If mJyouken.GetKoubai(DBLNULL) = "" Then
             AppMessageBox("未入力のデータがあります。確認してください。", MsgBoxStyle.Information)
             Return
         End If
@@ -45,7 +45,7 @@ Public Class DlgKentou03
 
     Private Sub DlgKentou03_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.CmbWakimizu.SelectedIndex = mJyouken.WakimizuIndex
-        Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         Me.UcSankouShirasu.ShowUCForm(m_hanteityep)
 
         ' 判定タイプ表示
@@ -58,7 +58,7 @@ Public Class DlgKentou03
         ' Keep the working copy in step with the combo, then refresh the gradient and table
         ' highlight that are drawn from it.
         mJyouken.WakimizuIndex = Me.CmbWakimizu.SelectedIndex
-        Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        Me.UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         SetCtrlColor()
     End Sub
 

@@ -20,7 +20,7 @@ Public Class DlgKentou06
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
-        Dim Keisu As Double = -1.0E+308
+        Dim Keisu As Double = DBLNULL
 
         ' An empty gradient string means a class or height is still unset, so the dialog stays
         ' open.
@@ -48,7 +48,7 @@ Public Class DlgKentou06
         Me.CmbKirido.SelectedIndex = Me.mJyouken.KiridoIndex
 
         'のり面勾配を初期化する
-        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(-1.0E+308))
+        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(DBLNULL))
 
         Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
         IsLoad = False
@@ -108,7 +108,7 @@ Public Class DlgKentou06
         Me.mJyouken.KiridoIndex = CmbKirido.SelectedIndex
 
         ' のり面勾配を変更する
-        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(-1.0E+308))
+        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(DBLNULL))
 
         ' コントロールの色を設定する
         Call SetCtrlColor()
@@ -122,7 +122,7 @@ Public Class DlgKentou06
         Me.mJyouken.KiridoIndex = CmbKirido.SelectedIndex
 
         ' のり面勾配を変更する
-        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(-1.0E+308))
+        Me.UcKoubai.SetKoubaiString(Me.mJyouken.GetKoubai(DBLNULL))
 
         ' コントロールの色を設定する
         Call SetCtrlColor()

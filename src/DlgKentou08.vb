@@ -29,7 +29,7 @@ Public Class DlgKentou08
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' GetKoubai returns an empty string while any required input is missing, so OK keeps the
         ' dialog open until a gradient can be derived.
-        Dim judge As String = mJyouken.GetKoubai(-1.0E+308)     '勾配
+        Dim judge As String = mJyouken.GetKoubai(DBLNULL)     '勾配
 
         '評価データが未入力の場合はメッセージ表示し終了
         If judge = "" Then
@@ -88,7 +88,7 @@ Public Class DlgKentou08
         CmbKirido.SelectedIndex = mJyouken.KiridoIndex
         CmbKubun2.Enabled = (mJyouken.Kubun1Index <> 2)
         Call SetCtrlColor()
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         ' m_hanteityep must be a valid index into HanteiTypeTBL.
         Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
         setImageData()
@@ -116,7 +116,7 @@ Public Class DlgKentou08
             CmbKubun2.Enabled = True
         End If
 
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         Call SetCtrlColor()
         Call setImageData()
 
@@ -129,7 +129,7 @@ Public Class DlgKentou08
         If IsLoad = True Then Exit Sub
 
         mJyouken.Kubun2Index = CmbKubun2.SelectedIndex
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         Call SetCtrlColor()
         Call setImageData()
 
@@ -141,7 +141,7 @@ Public Class DlgKentou08
         If IsLoad = True Then Exit Sub
 
         mJyouken.KiridoIndex = CmbKirido.SelectedIndex
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
         Call SetCtrlColor()
         Call setImageData()
 

@@ -18,7 +18,7 @@ Public Class DlgKentou10
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim zentai As Integer
         Dim sKoubai As String = ""
-        Dim nKoubai As Double = -1.0E+308
+        Dim nKoubai As Double = DBLNULL
 
         sKoubai = mJyouken.GetKoubai(zentai, nKoubai)
         ' An empty gradient string means input is missing, and zentai = 1 means a value is out of
@@ -65,8 +65,8 @@ Public Class DlgKentou10
 
         ' -1.0E+308 marks a coefficient that has not been entered. It is shown as an empty editor
         ' rather than as that number.
-        txtKiretuKeisuu.EditValue = IIf(mJyouken.KiretuKeisuu <> -1.0E+308, mJyouken.KiretuKeisuu, DBNull.Value)
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, -1.0E+308))
+        txtKiretuKeisuu.EditValue = IIf(mJyouken.KiretuKeisuu <> DBLNULL, mJyouken.KiretuKeisuu, DBNull.Value)
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
         Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
         setImageData()
 
@@ -78,9 +78,9 @@ Public Class DlgKentou10
             mJyouken.KiretuKeisuu = sender.Text
         Else
             ' Text that is not numeric, including empty text, is stored as the not-entered marker.
-            mJyouken.KiretuKeisuu = -1.0E+308
+            mJyouken.KiretuKeisuu = DBLNULL
         End If
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, -1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
 
         setImageData()
 

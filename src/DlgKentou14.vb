@@ -30,7 +30,7 @@ Public Class DlgKentou14
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         ' OK is refused while no gradient string is available for the current selection.
-        If mJyouken.GetKoubai(-1.0E+308) = "" Then
+        If mJyouken.GetKoubai(DBLNULL) = "" Then
 
             basMain.AppMessageBox("未入力のデータがあります。確認してください。", MsgBoxStyle.Information)
             Exit Sub
@@ -113,7 +113,7 @@ Public Class DlgKentou14
 
         CmbKirido.SelectedIndex = mJyouken.KiridoIndex
 
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
 
         ' 判定表名称の表示
         Me.Text = HanteiTypeTBL(m_hanteityep).HanteiMeisyou
@@ -133,7 +133,7 @@ Public Class DlgKentou14
         SetCtrlCmbKirido(mJyouken.KubunIndex)
         ' Read back from the combo because the rebuild may have cleared the selection.
         mJyouken.KiridoIndex = CmbKirido.SelectedIndex
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
 
         setImageData()
         setImageData2()        'Graph表示用関数
@@ -168,7 +168,7 @@ Public Class DlgKentou14
         If IsLoad = True Then Exit Sub
 
         mJyouken.KiridoIndex = CmbKirido.SelectedIndex
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(-1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(DBLNULL))
 
         ' Only PicGraph2 is redrawn; the table image depends on the class alone.
         setImageData()

@@ -53,7 +53,7 @@ Public Class DlgKentou16
         Dim rc As String
         Dim shikiiki As Integer
         ' This starts at -1.0E+308, the "not entered" marker used throughout this class.
-        Dim shikikakudo As Double = -1.0E+308
+        Dim shikikakudo As Double = DBLNULL
 
         rc = mJyouken.GetKoubai(shikiiki, shikikakudo)
         ' An empty result from GetKoubai means a required value is still unset.
@@ -138,10 +138,10 @@ Public Class DlgKentou16
     Private Sub DlgKentou16_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '地山条件画面，画面維持の場合
-        txtThita.EditValue = IIf(mJyouken.Thita <> -1.0E+308, mJyouken.Thita, DBNull.Value)
+        txtThita.EditValue = IIf(mJyouken.Thita <> DBLNULL, mJyouken.Thita, DBNull.Value)
         ' -1.0E+308 marks an unset value, and it is shown as an empty box through DBNull rather
         ' than as a number.
-        txtAlpha.EditValue = IIf(mJyouken.Alpha <> -1.0E+308, mJyouken.Alpha, DBNull.Value)
+        txtAlpha.EditValue = IIf(mJyouken.Alpha <> DBLNULL, mJyouken.Alpha, DBNull.Value)
 
         SetAlphaDash()
 
@@ -154,10 +154,10 @@ Public Class DlgKentou16
 
     'alpha'の設定
     Private Sub SetAlphaDash()
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, -1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
         ' By tan α' = cos θ · tan α, θ = 60 and α = 45 give tan α' = 0.5, so α' is about 26.6. θ =
         ' 0 gives α' = α, and θ = 90 gives 0.
-        txtAlphaDash.EditValue = IIf(mJyouken.AlphaDash <> -1.0E+308, mJyouken.AlphaDash, DBNull.Value)
+        txtAlphaDash.EditValue = IIf(mJyouken.AlphaDash <> DBLNULL, mJyouken.AlphaDash, DBNull.Value)
     End Sub
 
     '============================================================================
@@ -206,7 +206,7 @@ Public Class DlgKentou16
         Else
             ' Empty or non-numeric text resets Thita to the unset marker, so OK reports missing
             ' data instead of keeping the last value.
-            mJyouken.Thita = -1.0E+308
+            mJyouken.Thita = DBLNULL
         End If
 
         ' α', the gradient and the diagram are rebuilt on each focus loss so they follow the new
@@ -238,7 +238,7 @@ Public Class DlgKentou16
             mJyouken.Alpha = sender.Text
         Else
             ' The same rule as for θ applies, and a cleared α also blocks OK.
-            mJyouken.Alpha = -1.0E+308
+            mJyouken.Alpha = DBLNULL
         End If
 
         SetAlphaDash()

@@ -34,7 +34,7 @@ Public Class DlgKentou17
 
         ' An empty return means some input is missing. iRet 1 means a value is out of range.
         ' Either case keeps the dialog open.
-        sTmp = mJyouken.GetKoubai(iRet, -1.0E+308)
+        sTmp = mJyouken.GetKoubai(iRet, DBLNULL)
 
         '入力チェック
         If sTmp = "" Then
@@ -100,9 +100,9 @@ Public Class DlgKentou17
 
 
         'スピンコントロールに値を設定
-        txtThita.EditValue = IIf(mJyouken.Thita <> -1.0E+308, mJyouken.Thita, System.DBNull.Value)
+        txtThita.EditValue = IIf(mJyouken.Thita <> DBLNULL, mJyouken.Thita, System.DBNull.Value)
         ' -1.0E+308 marks an unentered value. It is shown as an empty field rather than a number.
-        txtAlpha.EditValue = IIf(mJyouken.Alpha <> -1.0E+308, mJyouken.Alpha, System.DBNull.Value)
+        txtAlpha.EditValue = IIf(mJyouken.Alpha <> DBLNULL, mJyouken.Alpha, System.DBNull.Value)
 
         SetAlphaDash()
 
@@ -120,7 +120,7 @@ Public Class DlgKentou17
             mJyouken.Thita = sender.Text
         Else
             ' Non-numeric or empty text is stored as the -1.0E+308 "not entered" marker.
-            mJyouken.Thita = -1.0E+308
+            mJyouken.Thita = DBLNULL
         End If
 
         'α'の表示
@@ -134,7 +134,7 @@ Public Class DlgKentou17
         If IsNumeric(sender.Text) Then
             mJyouken.Alpha = sender.Text
         Else
-            mJyouken.Alpha = -1.0E+308
+            mJyouken.Alpha = DBLNULL
         End If
 
         'α'の表示
@@ -151,10 +151,10 @@ Public Class DlgKentou17
     Private Sub SetAlphaDash()
 
 
-        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, -1.0E+308))
+        UcKoubai.SetKoubaiString(mJyouken.GetKoubai(0, DBLNULL))
 
         '値を表示
-        txtAlphaDash.EditValue = IIf(mJyouken.AlphaDash <> -1.0E+308, mJyouken.AlphaDash, System.DBNull.Value)
+        txtAlphaDash.EditValue = IIf(mJyouken.AlphaDash <> DBLNULL, mJyouken.AlphaDash, System.DBNull.Value)
     End Sub
 
     Private Sub SBtnKaisetu_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SBtnKaisetu.Click

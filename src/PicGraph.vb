@@ -130,7 +130,7 @@ Public Class PicGraph
         CmbKubun.SelectedIndex = mJyouken.KubunIndex
 
         ' -1.0E+308 marks "no cut height" and is shown as an empty spin edit.
-        txtKirido.EditValue = IIf(Not (mJyouken.Kirido = -1.0E+308), mJyouken.Kirido, DBNull.Value)      ' 切り土高（m）
+        txtKirido.EditValue = IIf(Not (mJyouken.Kirido = DBLNULL), mJyouken.Kirido, DBNull.Value)      ' 切り土高（m）
 
         UcKoubai.SetKoubaiString(mJyouken.GetKoubai())       '勾配ユーザコントロール
 
@@ -179,7 +179,7 @@ Public Class PicGraph
         Else
             ' Text that is not numeric, including an empty box, stores the "no cut height" marker
             ' rather than a number.
-            mJyouken.Kirido = -1.0E+308
+            mJyouken.Kirido = DBLNULL
         End If
         UcKoubai.SetKoubaiString(mJyouken.GetKoubai())
         SetCtrlColor()

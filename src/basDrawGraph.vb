@@ -469,7 +469,7 @@ Module basDrawGraph
         ' -1.0E+308 marks "no gradient chosen", and only that exact value yields the plain chart.
         ' Any other value takes the shaded path, and one that matches no branch below leaves the
         ' chart unshaded.
-        If koubai = -1.0E+308 Then
+        If koubai = DBLNULL Then
             g.DrawImage(mf01, InmageRect)
             g.Dispose()
             mf.Dispose()
@@ -546,7 +546,7 @@ Module basDrawGraph
 
         Call DrawAreaLeftTopPoint(g, bairitu, 0, 0)
 
-        If koubai = -1.0E+308 Then
+        If koubai = DBLNULL Then
             g.DrawImage(mf01, InmageRect)
             g.Dispose()
             mf.Dispose()
@@ -914,7 +914,7 @@ Module basDrawGraph
 
         Call DrawAreaLeftTopPoint(g, bairitu, 0, 0)
 
-        If koubai = -1.0E+308 Then
+        If koubai = DBLNULL Then
             g.DrawImage(mf01, InmageRect)
             g.Dispose()
             mf.Dispose()
@@ -1008,7 +1008,7 @@ Module basDrawGraph
 
         Call DrawAreaLeftTopPoint(g, bairitu, 0, 0)
 
-        If koubai = -1.0E+308 Then
+        If koubai = DBLNULL Then
             g.DrawImage(mf01, InmageRect)
             g.Dispose()
             mf.Dispose()

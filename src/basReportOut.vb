@@ -308,7 +308,7 @@ L0:
         WordFormName = FormName(GetAppPath() & "\templete\ReportTop3.doc")
         ' -1.0E+308 marks a gradient that was never decided. It prints as an empty placeholder
         ' instead of the huge negative number.
-        If BookItem.KetteiKoubai <> -1.0E+308 Then
+        If BookItem.KetteiKoubai <> DBLNULL Then
             SearchReplace(WordFormName.Application, "koubai", Format(BookItem.KetteiKoubai, PFormat.Koubai), False)
         Else
             SearchReplace(WordFormName.Application, "koubai", "", False)
@@ -697,9 +697,9 @@ L1:
                 ' -1.0E+308 marks an open end of a range and prints as an empty cell. A row
                 ' with no lower bound therefore reads as just ～ and the upper bound, and one
                 ' with no upper bound as the lower bound and ～.
-                item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
                 item1.Add("～")
-                item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
                 item1.Add(RangeString(i))
                 TableItem.Add(item1)
                 item1 = Nothing
@@ -797,9 +797,9 @@ L1:
             TableItem = New Collection
             For i As Integer = 1 To RangeFrom.Count
                 item1 = New Collection
-                item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
                 item1.Add("～")
-                item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
                 item1.Add(RangeString(i))
                 TableItem.Add(item1)
                 item1 = Nothing
@@ -880,9 +880,9 @@ L1:
             TableItem = New Collection
             For i As Integer = 1 To RangeFrom.Count
                 item1 = New Collection
-                item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
                 item1.Add("～")
-                item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
                 item1.Add(RangeString(i))
                 TableItem.Add(item1)
                 item1 = Nothing
@@ -1078,9 +1078,9 @@ L1:
             TableItem = New Collection
             For i As Integer = 1 To RangeFrom.Count
                 item1 = New Collection
-                item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
                 item1.Add("～")
-                item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
                 item1.Add(RangeString(i))
                 TableItem.Add(item1)
                 item1 = Nothing
@@ -1168,9 +1168,9 @@ L1:
             TableItem = New Collection
             For i As Integer = 1 To RangeFrom.Count
                 item1 = New Collection
-                item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
                 item1.Add("～")
-                item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+                item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
                 item1.Add(RangeString(i))
                 TableItem.Add(item1)
                 item1 = Nothing
@@ -1321,9 +1321,9 @@ L0:
         TableItem = New Collection
         For i As Integer = 1 To RangeFrom.Count
             item1 = New Collection
-            item1.Add(IIf(RangeFrom(i) <> -1.0E+308, Format(RangeFrom(i), PFormat.Koubai), ""))
+            item1.Add(IIf(RangeFrom(i) <> DBLNULL, Format(RangeFrom(i), PFormat.Koubai), ""))
             item1.Add("～")
-            item1.Add(IIf(RangeTo(i) <> -1.0E+308, Format(RangeTo(i), PFormat.Koubai), ""))
+            item1.Add(IIf(RangeTo(i) <> DBLNULL, Format(RangeTo(i), PFormat.Koubai), ""))
             item1.Add(RangeString(i))
             TableItem.Add(item1)
             item1 = Nothing

@@ -57,7 +57,7 @@ Public Class frmKoubaiList
         End If
         ' -1.0E+308 means no slope has been entered. EditKoubai_EditValueChanged stores it when
         ' the text is not numeric.
-        If mBookItem.KetteiKoubai = -1.0E+308 Then
+        If mBookItem.KetteiKoubai = DBLNULL Then
             Call AppMessageBox("切土のり面勾配が未入力です。", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -110,7 +110,7 @@ Public Class frmKoubaiList
         UcTitlebar1.Width = Me.Width
         Call UcTitlebar1.setTitle("勾配の決定および検討書")
 
-        If mBookItem.KetteiKoubai = -1.0E+308 Then
+        If mBookItem.KetteiKoubai = DBLNULL Then
             EditKoubai.EditValue = System.DBNull.Value
         Else
             EditKoubai.Value = mBookItem.KetteiKoubai
@@ -238,7 +238,7 @@ Public Class frmKoubaiList
         If IsNumeric(EditKoubai.Text) Then
             mBookItem.KetteiKoubai = Convert.ToDouble(EditKoubai.Value)
         Else
-            mBookItem.KetteiKoubai = -1.0E+308
+            mBookItem.KetteiKoubai = DBLNULL
         End If
     End Sub
 

@@ -170,7 +170,7 @@ Public Class ReportTests
                    Assert.Equal("1.5", f.EditKoubai.Text)
                    f.EditKoubai.Text = ""
                    m.Button1.PerformClick()
-                   Assert.Equal(-1.0E+308, PDataMain.BookInfo.Item(1).KetteiKoubai)
+                   Assert.Equal(DBLNULL, PDataMain.BookInfo.Item(1).KetteiKoubai)
                    m.Button4.PerformClick()
                    Assert.Equal("", ListOf(m).EditKoubai.Text)
                End Sub)
