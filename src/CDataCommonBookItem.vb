@@ -21,7 +21,7 @@ Public Class CDataCommonBookItem
     ''' Rows 0 to 17 are indexed by hanteitype and columns 0 to 3 by book. SetDataKekkaList reads
     ''' rows 1 to 17 only, and column 0 is its default main book.
     ''' </summary>
-    Private mKentouCheckList(17, 3) As CDataKentouItem
+    Private mKentouCheckList(HanteiTypeTBLCount, BOOK_COUNT) As CDataKentouItem
 
     Private mKekkaList As New List(Of CDataKekkaItem)
 
@@ -67,8 +67,8 @@ Public Class CDataCommonBookItem
         Call mPrintOption.InitData()
 
         '進捗本表の検討チェックリストと検討結果の一覧情報をクリア
-        For ii = 0 To 17
-            For j = 0 To 3
+        For ii = 0 To HanteiTypeTBLCount
+            For j = 0 To BOOK_COUNT
                 ' Every cell gets a fresh item because CheckModify calls into every cell and
                 ' SetDataKekkaList into every cell of rows 1 to 17 without checking for Nothing.
                 mKentouCheckList(ii, j) = New CDataKentouItem
@@ -124,8 +124,8 @@ Public Class CDataCommonBookItem
         mPrintOption.Copy(vData.PrintOption)
 
         '進捗本表の検討チェックリストと検討結果の一覧情報をコピー
-        For ii = 0 To 17
-            For j = 0 To 3
+        For ii = 0 To HanteiTypeTBLCount
+            For j = 0 To BOOK_COUNT
                 mKentouCheckList(ii, j).Copy(vData.Item(ii, j))
             Next j
         Next ii
@@ -201,8 +201,8 @@ Public Class CDataCommonBookItem
         End If
 
         '進捗本表の検討チェックリストと検討結果の一覧情報を比較
-        For ii = 0 To 17
-            For j = 0 To 3
+        For ii = 0 To HanteiTypeTBLCount
+            For j = 0 To BOOK_COUNT
                 If mKentouCheckList(ii, j).CheckModify(vData.Item(ii, j)) Then
                     CheckModify = True
                     Exit Function
@@ -588,7 +588,7 @@ Public Class CDataCommonBookItem
             Exit Sub
         End If
 
-        For ii = 1 To 17
+        For ii = 1 To HanteiTypeTBLCount
             '制約条件にチェックがある場合
             'チェック済みでテーブルにない場合にデータをセット
             addsststus = False
@@ -633,13 +633,13 @@ Public Class CDataCommonBookItem
             'サブ項目がある場合は
             'メイン項目と組の項目を検索する
             subbookindex = 0
-            For ii = 1 To 3
+            For ii = 1 To BOOK_COUNT
                 If mainbookindex <> ii Then
                     mainbookarray(subbookindex) = ii
                     subbookindex = subbookindex + 1
                 End If
             Next ii
-            For ii = 1 To 17
+            For ii = 1 To HanteiTypeTBLCount
                 addsststus = False
                 '対象となる組の制約条件にチェックがある場合
                 If mKentouCheckList(ii, mainbookarray(0)).Checked = True Or mKentouCheckList(ii, mainbookarray(1)).Checked = True Then

@@ -29,7 +29,7 @@ Imports VB = Microsoft.VisualBasic
         ' The list's own InitData runs first, then AddNew is called three times; SelectBookIndex
         ' starts at 1.
         mBookInfo.InitData()
-        For wIndex As Integer = 1 To 3
+        For wIndex As Integer = 1 To BOOK_COUNT
             mBookInfo.AddNew()
         Next wIndex
         m_Gyoumumei = ""

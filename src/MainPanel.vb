@@ -769,7 +769,7 @@ L0:
         Dim MenuTemp As New MenuStrip
 
 
-        For i = 0 To 3
+        For i = MinFileMenuIndex To MaxFileMenuIndex
             s = GetFileName(i)
 
             '文字の前に1～にあたる数を表示する

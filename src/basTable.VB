@@ -27,7 +27,7 @@ Module basTable
     Public HanteiTypeTBL(HanteiTypeTBLCount) As TypHanteiType
     Public BaseNorikoubaiReportTBL(BaseNorikoubaiReportTBLCount) As TypeBaseNorikoubaiReportTBL
 
-    Public pKentouList(HanteiTypeTBLCount, 3) As Boolean
+    Public pKentouList(HanteiTypeTBLCount, BOOK_COUNT) As Boolean
 
     Public Sub SetDataInitTABLE()
         SetHanteiTypeTBLtoItem(0, 0, "標準のり面勾配")

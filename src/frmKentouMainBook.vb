@@ -135,7 +135,7 @@ Public Class frmKentouMainBook
         Dim row As Integer
         ' row advances only for checks the selected book lists. Grid rows therefore follow the
         ' same order SetSpredJyouken used.
-        For i As Integer = 0 To 17
+        For i As Integer = 0 To HanteiTypeTBLCount
             If basTable.pKentouList(i, Me.mDataMain.SelectBookIndex) Then
                 Me.SprdMain.ActiveSheet.Cells(row, SprdMainCol.col4).Value = Me.mBookItem.Item(i, Me.mDataMain.SelectBookIndex).Checked
                 Me.SprdMain.ActiveSheet.Cells(row, SprdMainCol.col3).Value = Me.mBookItem.Item(i, Me.mDataMain.SelectBookIndex).KekkaKoubai
@@ -220,7 +220,7 @@ Public Class frmKentouMainBook
         Dim idx As Integer
         ' Each listed check adds one row. Setting RowCount from idx also drops the placeholder
         ' rows laid out in the designer.
-        For i As Integer = 1 To 17
+        For i As Integer = 1 To HanteiTypeTBLCount
             If basTable.pKentouList(i, Me.mDataMain.SelectBookIndex) Then
                 idx = idx + 1
                 Me.SprdMain.Sheets(0).RowCount = idx
@@ -244,12 +244,12 @@ Public Class frmKentouMainBook
         Dim flag As Boolean
         Dim cbo As New FarPoint.Win.Spread.CellType.CheckBoxCellType
         Dim Text As New FarPoint.Win.Spread.CellType.TextCellType
-        For i As Integer = 1 To 17
+        For i As Integer = 1 To HanteiTypeTBLCount
             flag = False
             'まず、このメニューが選択されていない場合のみ処理を行う
             If Not basTable.pKentouList(i, Me.mDataMain.SelectBookIndex) Then
                 '基準書で選択されているかを見る
-                For j As Integer = 1 To 3
+                For j As Integer = 1 To BOOK_COUNT
                     If Me.mDataMain.SelectBookIndex <> j Then
                         If basTable.pKentouList(i, j) Then
                             flag = True
@@ -274,7 +274,7 @@ Public Class frmKentouMainBook
                 ' Column 3 is the lower-indexed other book and column 4 the higher. This must stay
                 ' in step with Lblbook1Index and Lblbook2Index set in Load.
                 col = 3               '検討項目は3列目から
-                For j As Integer = 1 To 3
+                For j As Integer = 1 To BOOK_COUNT
                     If Me.mDataMain.SelectBookIndex <> j Then
                         If basTable.pKentouList(i, j) Then
                             ' The same checkbox and text cell-type objects are shared by every
@@ -716,7 +716,7 @@ Public Class frmKentouMainBook
         ' order used to build the rows. A row past the end changes nothing.
         Dim idx As Integer = 0
 
-        For i As Integer = 1 To 17
+        For i As Integer = 1 To HanteiTypeTBLCount
             If basTable.pKentouList(i, bookIndex) Then
                 If idx = row Then
                     Me.mBookItem.Item(i, bookIndex).Checked = CBool(sprdObj.ActiveSheet.Cells(row, col).Value)
@@ -756,7 +756,7 @@ Public Class frmKentouMainBook
         Dim addflag As Boolean
 
         'まず、チェックが入っているものを優先で入れていく
-        For i As Integer = 1 To 17
+        For i As Integer = 1 To HanteiTypeTBLCount
             'チェングが入っていればリストに入れる
             If Me.mBookItem.Item(i, Me.mDataMain.SelectBookIndex).Checked Then
                 addflag = False             'リストに入っているかの判定フラグ
