@@ -16,7 +16,6 @@ Module basReportOut
         ' Example: cover, summary, then a type 01 result (2 pages) and a type 08 result (3
         ' pages) report 1, 2, 3 and 5 and end at 8.
         PrintPage = 1
-        BookItem = New CDataCommonBookItem
         BookItem = theDataMain.BookInfo.Item(theDataMain.SelectBookIndex)
         '標紙印刷
         If BookItem.PrintOption.IsHyoushi = True Then
@@ -119,7 +118,6 @@ L1:
         ' Starting at -1 means a HanteiType with no matching Case stops the whole print at the
         ' caller.
         ret = -1
-        BookItem = New CDataCommonBookItem
         BookItem = theDataMain.BookInfo.Item(theDataMain.SelectBookIndex)
         Select Case HanteiType
             ' Only this type lets its writer set pageCount, because the length of the
@@ -709,7 +707,6 @@ L1:
             FormDock(WordFormName)
             WordFormName = FormName(GetAppPath() & "\templete\Report06_2.doc")
 
-            item1 = New Collection
             ' KiridoIndex is 0-based and TableItem is a 1-based Collection, hence the +1.
             ' KiridoIndex must be below RangeFrom.Count, or the lookup raises an error that
             ' ends the section through L1.
@@ -807,7 +804,6 @@ L1:
             MakeTable(WordFormName.Application, TableItem, 4, RangeFrom.Count, 2, 2)
             FormDock(WordFormName)
             WordFormName = FormName(GetAppPath() & "\templete\Report07_5.doc")
-            item1 = New Collection
             ' Same 0-based to 1-based row lookup as in type 06. KiridoIndex must address an
             ' existing row.
             item1 = TableItem(BookItem.Jyouken07.KiridoIndex + 1)
@@ -890,7 +886,6 @@ L1:
             MakeTable(WordFormName.Application, TableItem, 4, RangeFrom.Count, 2, 2)
             FormDock(WordFormName)
             WordFormName = FormName(GetAppPath() & "\templete\Report08_4.doc")
-            item1 = New Collection
             ' Same row lookup as in type 06. The quoted range is the row of the chosen cut
             ' height.
             item1 = TableItem(BookItem.Jyouken08.KiridoIndex + 1)
@@ -1089,7 +1084,6 @@ L1:
 
             FormDock(WordFormName)
             WordFormName = FormName(GetAppPath() & "\templete\Report12_3.doc")
-            item1 = New Collection
             item1 = TableItem(BookItem.Jyouken12.KiridoIndex + 1)
             SearchReplace(WordFormName.Application, "kiridodaka", item1(1) & item1(2) & item1(3), False)
             SearchReplace(WordFormName.Application, "koubai", BookItem.Jyouken12.GetKoubai, False)
@@ -1179,7 +1173,6 @@ L1:
             FormDock(WordFormName)
 
             WordFormName = FormName(GetAppPath() & "\templete\Report13_4.doc")
-            item1 = New Collection
             item1 = TableItem(BookItem.Jyouken13.KiridoIndex + 1)
             SearchReplace(WordFormName.Application, "kiridodaka", item1(1) & item1(2) & item1(3), False)
             SearchReplace(WordFormName.Application, "koubai", BookItem.Jyouken13.GetKoubai, False)
