@@ -32,16 +32,8 @@ Module basDrawing
 
         Dim rect As Rectangle
         Dim left, top As Double
-        If (0 <= x) Then
-            left = x - r
-        Else
-            left = x - r
-        End If
-        If (0 <= y) Then
-            top = y + r
-        Else
-            top = y + r
-        End If
+        left = x - r
+        top = y + r
         rect = New Rectangle(left * bairitu, -top * bairitu, r * 2 * bairitu, r * 2 * bairitu)
         If startangle = 0 And endangle = 360 Then
             Objg.DrawArc(penColor, rect, startangle, endangle)

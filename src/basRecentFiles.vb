@@ -9,7 +9,6 @@ Module basRecentFiles
 
     Private files_ As Object
 
-    Private Declare Function lstrlen Lib "kernel32" Alias "lstrlenA" (ByVal lpString As String) As Integer
 
 
     Public Sub LoadRecentFilesFromReg()
