@@ -645,7 +645,7 @@ Public Class CDataCommonBookItem
                 If mKentouCheckList(ii, mainbookarray(0)).Checked = True Or mKentouCheckList(ii, mainbookarray(1)).Checked = True Then
 
                     '制約チェックがある組の小さい方の判定を行う
-                    If mainbookarray(0) <> 0 Then
+                    If mKentouCheckList(ii, mainbookarray(0)).Checked = True Then
                         type = mKentouCheckList(ii, mainbookarray(0)).HanteiType
                         subbookindex = mainbookarray(0)
                     Else

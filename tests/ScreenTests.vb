@@ -248,6 +248,23 @@ Public Class ScreenTests
                    Dim book = basMain.PDataMain.BookInfo.Item(1)
                    Assert.True(book.Item(11, 2).Checked)
                    Assert.Contains(book.KekkaList, Function(k) k.HanteiType = 11 AndAlso k.MainBookType = 2)
+                   ' Book 3 chosen: check 11 is listed by book 2 alone, the second of the pair: leaving step 2 keeps its one entry.
+                   Flow(m.Button1)
+                   Screen(Of frmBook)(m).ChkSelectBook3.Checked = True
+                   Flow(m.Button3)
+                   f = Screen(Of frmKentouMainBook)(m)
+                   f.ChkOthersReference.Checked = True
+                   UI.OnModal(Sub(d)
+                                  Dim dlg = DirectCast(d, DlgKentou11)
+                                  dlg.CmbKubun.SelectedIndex = 1
+                                  dlg.OK_Button.PerformClick()
+                              End Sub)
+                   ClickCell(f.SprdSub, 0, 0)
+                   Flow(m.Button2)
+                   Flow(m.Button4)
+                   Dim other = Assert.Single(Working(m).BookInfo.Item(3).KekkaList, Function(k) k.MainBookType = 2)
+                   Assert.Equal(11, other.HanteiType)
+                   Assert.Equal("1：0.5～", other.KekkaKoubai)
                End Sub)
         Assert.Empty(UI.Unexpected)
     End Sub
