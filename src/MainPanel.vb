@@ -306,7 +306,7 @@ Public Class MainPanel
 
         Dim result As Boolean
 
-        If Not IsLoad Then
+        If Not IsLoad AndAlso Not IsNothing(mChildForm) Then
             result = mChildForm.IsChangedData(PDataMain)
         End If
         If result = True Then
@@ -365,7 +365,7 @@ Public Class MainPanel
     End Sub
 
     ' ファイルロード
-    Private Sub LoadDataMain(fileName As String)
+    Private Function LoadDataMain(fileName As String) As Boolean
 
         On Error GoTo L0
 
@@ -390,17 +390,20 @@ Public Class MainPanel
         ' ロードの時点では変更は行われていない
         mChangeFlag = False
 
-        Exit Sub
+        Return True
 L0:
 
         AppMessageBox("読み込みに失敗しました。", MsgBoxStyle.Information)
+        currentFileName_ = ""
 
-
-    End Sub
+        Return False
+    End Function
 
     ' ファイルセーブ
     Private Function SaveDataMain(fileName As String) As Boolean
         Dim result As Boolean = False
+
+        On Error GoTo L0
 
         ' アセンブリのバージョンから
         Dim fvi As FileVersionInfo = _
@@ -427,7 +430,11 @@ L0:
         result = True
 
         Return result
+L0:
 
+        AppMessageBox("保存に失敗しました。", MsgBoxStyle.Information)
+
+        Return result
     End Function
 
     ' アプリケーションのPDF表示
@@ -554,7 +561,7 @@ L0:
 
         'ダイアログを表示
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
-            LoadDataMain(OpenFileDialog1.FileName)
+            Dim loaded As Boolean = LoadDataMain(OpenFileDialog1.FileName)
 
             '最近使ったファイルを更新
             UpdateRecentFiles(currentFileName_)
@@ -572,7 +579,7 @@ L0:
             result = True
 
             '現在のファイル名を更新
-            currentFileName_ = OpenFileDialog1.FileName
+            If loaded Then currentFileName_ = OpenFileDialog1.FileName
         End If
 
         IsLoad = False
@@ -685,7 +692,9 @@ L0:
 
         Else
             ' シリアライズし上書き保存
-            SaveDataMain(currentFileName_)
+            If Not SaveDataMain(currentFileName_) Then
+                Exit Sub
+            End If
         End If
 
 
@@ -734,7 +743,7 @@ L0:
             result = SaveDataMain(SaveFileDialog1.FileName)
 
             'File Nameをcurrent File Nameに設定する
-            currentFileName_ = SaveFileDialog1.FileName
+            If result Then currentFileName_ = SaveFileDialog1.FileName
         Else
             result = False
         End If

@@ -118,6 +118,7 @@ Public Class MainWindowTests
     Public Sub OverwriteSaveThenOpenDialogLoadsTheLatestSave()
         Dim file = TempProject("overwrite")
         Dim m = UI.NewProject()
+        Dim texts As New List(Of String)
         Try
             UI.Run(Sub()
                        Screen(Of frmBook)(m).TextGyoumumei.Text = "第1版"
@@ -139,9 +140,21 @@ Public Class MainWindowTests
                        Assert.Equal("第2版の備考", basMain.PDataMain.Bikou)
                        Assert.IsType(Of frmBook)(m.ActiveMdiChild)
                        Assert.EndsWith("[" & Path.GetFileName(file) & "]", m.Text)
+                       ' A save that fails says so, and the edit still counts as unsaved.
+                       IO.File.Delete(file)
+                       IO.Directory.CreateDirectory(file)
+                       Screen(Of frmBook)(m).TextBikou.Text = "第3版の備考"
+                       UI.Answer(texts)
+                       m.MenuFile_Overwrite.PerformClick()
+                       UI.Pump()
+                       UI.Answer(texts, DialogResult.Cancel)
+                       m.MenuFile_New.PerformClick()
+                       UI.Pump()
                    End Sub)
+            Assert.Equal({"保存に失敗しました。", "データが変更されています。保存しますか？"}, texts)
             Assert.Empty(UI.Unexpected)
         Finally
+            If IO.Directory.Exists(file) Then IO.Directory.Delete(file)
             IO.File.Delete(file)
         End Try
     End Sub
@@ -203,6 +216,8 @@ Public Class MainWindowTests
                        UI.Pump()
                        ' The failed read has let go of the file: it can be written again.
                        IO.File.WriteAllText(file, "")
+                       ' The cleared project no longer stands for that file, so 上書き保存 cannot write over it.
+                       Assert.DoesNotContain(Path.GetFileName(file), m.Text)
                    End Sub)
             Assert.Equal({"旧データファイルの読み込みです", "読み込みに失敗しました。"}, texts)
             Assert.Empty(UI.Unexpected)
