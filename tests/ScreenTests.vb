@@ -231,12 +231,15 @@ Public Class ScreenTests
                    Assert.Equal(DevExpress.XtraEditors.SplitPanelVisibility.Both, f.SplitContainerControl1.PanelVisibility)
                    Assert.True(Working(m).BookInfo.Item(1).IsSubBook)
                    ' Row 0 is check 11 (しらす, 鹿児島県), listed by book 2 only: column ① is book 2.
-                   UI.OnModal(Sub(d)
-                                  Dim dlg = DirectCast(d, DlgKentou11)
-                                  dlg.CmbKubun.SelectedIndex = 1
-                                  dlg.OK_Button.PerformClick()
-                              End Sub)
-                   ClickCell(f.SprdSub, 0, 0)
+                   Dim runCheck11 = Sub(g As frmKentouMainBook)
+                                        UI.OnModal(Sub(d)
+                                                       Dim dlg = DirectCast(d, DlgKentou11)
+                                                       dlg.CmbKubun.SelectedIndex = 1
+                                                       dlg.OK_Button.PerformClick()
+                                                   End Sub)
+                                        ClickCell(g.SprdSub, 0, 0)
+                                    End Sub
+                   runCheck11(f)
                    Dim item = Function() Working(m).BookInfo.Item(1).Item(11, 2)
                    Assert.True(item().Checked)
                    Assert.Equal("1：0.5～", CStr(f.SprdSub.Sheets(0).Cells(0, 2).Value))
@@ -254,12 +257,7 @@ Public Class ScreenTests
                    Flow(m.Button3)
                    f = Screen(Of frmKentouMainBook)(m)
                    f.ChkOthersReference.Checked = True
-                   UI.OnModal(Sub(d)
-                                  Dim dlg = DirectCast(d, DlgKentou11)
-                                  dlg.CmbKubun.SelectedIndex = 1
-                                  dlg.OK_Button.PerformClick()
-                              End Sub)
-                   ClickCell(f.SprdSub, 0, 0)
+                   runCheck11(f)
                    Flow(m.Button2)
                    Flow(m.Button4)
                    Dim other = Assert.Single(Working(m).BookInfo.Item(3).KekkaList, Function(k) k.MainBookType = 2)
